@@ -1,0 +1,76 @@
+Option Explicit On
+
+Public Module AHPpriorities
+
+#Region "Variables"
+
+    Public sng_TotalPrioritiesB1 As Single
+
+#End Region
+
+    Public Sub AHPpriorities()
+
+    End Sub
+
+#Region "Funktioner"
+    ''' <summary>
+    ''' Priority of one row: the matrix is squared and that row's total in the squared matrix is
+    ''' returned.
+    ''' </summary>
+    Public Function Prio30(ByVal sng_RowNumber As Single, ByVal DoubleArray(,) As Double) As Double  'Rank the idea
+        Dim NTR As Single
+        Dim DataMatrix(,) As Double
+        Dim SQ(,) As Double ' 30-06
+
+        NTR = GetTotalNumberofRowsinMatrix1(DoubleArray)
+
+        ReDim DataMatrix(NTR - 1, NTR - 1)
+        ReDim SQ(NTR - 1, NTR - 1)
+
+        DataMatrix = DoubleArray   'DoubleArrayMatrix -sätts tillbaka fr a beräkna rankordning per rad
+        SQ = Squareit(NTR, NTR, DataMatrix)
+
+        Prio30 = Sum30(SQ, NTR, sng_RowNumber)
+
+        Return Prio30
+
+    End Function
+
+    Public Function GetTotalNumberofRowsinMatrix1(ByVal DoubleArray(,) As Double) 'Total antal rader
+
+        Dim I As Integer
+        Dim dblTotalNumberofRows As Integer
+
+        ' Assumes a square matrix, so rows are the square root of the element count: 16 elements
+        ' give 4.
+        dblTotalNumberofRows = Math.Sqrt(DoubleArray.Length) 'DoubleArrayMatrix2 and DoubleArrayMatrix all the same; total matrix
+
+        Return dblTotalNumberofRows
+
+    End Function
+
+    Public Function Sum30(ByVal SquaredArray(,) As Double, ByVal intNumberofRows As Integer, ByVal sng_RowNumber As Single) As Double  'Ta ut en rad att räkna rank på
+        Dim I As Integer
+        Dim DataArray() As Double
+        Dim dbl As Double
+
+        ReDim DataArray(intNumberofRows)
+
+        DataArray = GetRowTotals(SquaredArray)
+
+        For I = 0 To intNumberofRows - 1
+            ' Rows count from 0; a number outside 0 to n-1 matches nothing and 0 is returned.
+            If I = sng_RowNumber = True Then
+                dbl = DataArray(I)
+            End If
+        Next
+
+        Sum30 = dbl
+
+        Return Sum30
+
+    End Function
+
+#End Region
+
+End Module

@@ -1,0 +1,697 @@
+Partial Public Class Form_AHP
+
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Runs only when focus leaves the box, so a typed value is not stored until then. Entering 4
+    ''' here stores 4 at (2, 8) and 0.25 at (8, 2). Every txtW handler below does the same for its
+    ''' own pair.
+    ''' </summary>
+    Private Sub txtW2_8_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW2_8.LostFocus
+        'Called when the comparison value of Feature 2 against Feature 8 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW2_8.Text)) Then txtW2_8.Text = ""
+        ' An emptied box only blanks the reciprocal label. sngW(2, 8) and sngW(8, 2) keep whatever
+        ' they held before, and the same holds in every handler below.
+        If Not (txtW2_8.Text = "") Then
+            ' This implicit String-to-Single conversion uses the current culture's number format
+            ' and keeps about seven significant digits.
+            sngW(2, 8) = txtW2_8.Text
+            ' A value of 0 passes IsNumeric, and the Single division then gives positive infinity
+            ' instead of raising an error. Negative values also pass and get a negative
+            ' reciprocal.
+            sngW(8, 2) = 1 / sngW(2, 8)
+            ' Shows two to four decimals. For example, 1/4 shows as 0.25, 1/8 as 0.125 and 1/3 as
+            ' 0.3333.
+            lblW8_2.Text = Format(sngW(8, 2), "###0.00##")
+        Else
+            lblW8_2.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW2_9_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW2_9.LostFocus
+        'Called when the comparison value of Feature 2 against Feature 9 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW2_9.Text)) Then txtW2_9.Text = ""
+        If Not (txtW2_9.Text = "") Then
+            sngW(2, 9) = txtW2_9.Text
+            sngW(9, 2) = 1 / sngW(2, 9)
+            lblW9_2.Text = Format(sngW(9, 2), "###0.00##")
+        Else
+            lblW9_2.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW2_10_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW2_10.LostFocus
+        'Called when the comparison value of Feature 2 against Feature 10 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW2_10.Text)) Then txtW2_10.Text = ""
+        If Not (txtW2_10.Text = "") Then
+            sngW(2, 10) = txtW2_10.Text
+            sngW(10, 2) = 1 / sngW(2, 10)
+            lblW10_2.Text = Format(sngW(10, 2), "###0.00##")
+        Else
+            lblW10_2.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW3_4_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW3_4.LostFocus
+        'Called when the comparison value of Feature 3 against Feature 4 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW3_4.Text)) Then txtW3_4.Text = ""
+        If Not (txtW3_4.Text = "") Then
+            sngW(3, 4) = txtW3_4.Text
+            sngW(4, 3) = 1 / sngW(3, 4)
+            lblW4_3.Text = Format(sngW(4, 3), "###0.00##")
+        Else
+            lblW4_3.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW3_5_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW3_5.LostFocus
+        'Called when the comparison value of Feature 3 against Feature 5 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW3_5.Text)) Then txtW3_5.Text = ""
+        If Not (txtW3_5.Text = "") Then
+            sngW(3, 5) = txtW3_5.Text
+            sngW(5, 3) = 1 / sngW(3, 5)
+            lblW5_3.Text = Format(sngW(5, 3), "###0.00##")
+        Else
+            lblW5_3.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW3_6_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW3_6.LostFocus
+        'Called when the comparison value of Feature 3 against Feature 6 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW3_6.Text)) Then txtW3_6.Text = ""
+        If Not (txtW3_6.Text = "") Then
+            sngW(3, 6) = txtW3_6.Text
+            sngW(6, 3) = 1 / sngW(3, 6)
+            lblW6_3.Text = Format(sngW(6, 3), "###0.00##")
+        Else
+            lblW6_3.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW3_7_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW3_7.LostFocus
+        'Called when the comparison value of Feature 3 against Feature 7 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW3_7.Text)) Then txtW3_7.Text = ""
+        If Not (txtW3_7.Text = "") Then
+            sngW(3, 7) = txtW3_7.Text
+            sngW(7, 3) = 1 / sngW(3, 7)
+            lblW7_3.Text = Format(sngW(7, 3), "###0.00##")
+        Else
+            lblW7_3.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW3_8_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW3_8.LostFocus
+        'Called when the comparison value of Feature 3 against Feature 8 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW3_8.Text)) Then txtW3_8.Text = ""
+        If Not (txtW3_8.Text = "") Then
+            sngW(3, 8) = txtW3_8.Text
+            sngW(8, 3) = 1 / sngW(3, 8)
+            lblW8_3.Text = Format(sngW(8, 3), "###0.00##")
+        Else
+            lblW8_3.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW3_9_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW3_9.LostFocus
+        'Called when the comparison value of Feature 3 against Feature 9 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW3_9.Text)) Then txtW3_9.Text = ""
+        If Not (txtW3_9.Text = "") Then
+            sngW(3, 9) = txtW3_9.Text
+            sngW(9, 3) = 1 / sngW(3, 9)
+            lblW9_3.Text = Format(sngW(9, 3), "###0.00##")
+        Else
+            lblW9_3.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW3_10_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW3_10.LostFocus
+        'Called when the comparison value of Feature 3 against Feature 10 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW3_10.Text)) Then txtW3_10.Text = ""
+        If Not (txtW3_10.Text = "") Then
+            sngW(3, 10) = txtW3_10.Text
+            sngW(10, 3) = 1 / sngW(3, 10)
+            lblW10_3.Text = Format(sngW(10, 3), "###0.00##")
+        Else
+            lblW10_3.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW4_5_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW4_5.LostFocus
+        'Called when the comparison value of Feature 4 against Feature 5 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW4_5.Text)) Then txtW4_5.Text = ""
+        If Not (txtW4_5.Text = "") Then
+            sngW(4, 5) = txtW4_5.Text
+            sngW(5, 4) = 1 / sngW(4, 5)
+            lblW5_4.Text = Format(sngW(5, 4), "###0.00##")
+        Else
+            lblW5_4.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW4_6_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW4_6.LostFocus
+        'Called when the comparison value of Feature 4 against Feature 6 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW4_6.Text)) Then txtW4_6.Text = ""
+        If Not (txtW4_6.Text = "") Then
+            sngW(4, 6) = txtW4_6.Text
+            sngW(6, 4) = 1 / sngW(4, 6)
+            lblW6_4.Text = Format(sngW(6, 4), "###0.00##")
+        Else
+            lblW6_4.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW4_7_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW4_7.LostFocus
+        'Called when the comparison value of Feature 4 against Feature 7 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW4_7.Text)) Then txtW4_7.Text = ""
+        If Not (txtW4_7.Text = "") Then
+            sngW(4, 7) = txtW4_7.Text
+            sngW(7, 4) = 1 / sngW(4, 7)
+            lblW7_4.Text = Format(sngW(7, 4), "###0.00##")
+        Else
+            lblW7_4.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW4_8_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW4_8.LostFocus
+        'Called when the comparison value of Feature 4 against Feature 8 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW4_8.Text)) Then txtW4_8.Text = ""
+        If Not (txtW4_8.Text = "") Then
+            sngW(4, 8) = txtW4_8.Text
+            sngW(8, 4) = 1 / sngW(4, 8)
+            lblW8_4.Text = Format(sngW(8, 4), "###0.00##")
+        Else
+            lblW8_4.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW4_9_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW4_9.LostFocus
+        'Called when the comparison value of Feature 4 against Feature 9 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW4_9.Text)) Then txtW4_9.Text = ""
+        If Not (txtW4_9.Text = "") Then
+            sngW(4, 9) = txtW4_9.Text
+            sngW(9, 4) = 1 / sngW(4, 9)
+            lblW9_4.Text = Format(sngW(9, 4), "###0.00##")
+        Else
+            lblW9_4.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW4_10_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW4_10.LostFocus
+        'Called when the comparison value of Feature 4 against Feature 10 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW4_10.Text)) Then txtW4_10.Text = ""
+        If Not (txtW4_10.Text = "") Then
+            sngW(4, 10) = txtW4_10.Text
+            sngW(10, 4) = 1 / sngW(4, 10)
+            lblW10_4.Text = Format(sngW(10, 4), "###0.00##")
+        Else
+            lblW10_4.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW5_6_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW5_6.LostFocus
+        'Called when the comparison value of Feature 5 against Feature 6 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW5_6.Text)) Then txtW5_6.Text = ""
+        If Not (txtW5_6.Text = "") Then
+            sngW(5, 6) = txtW5_6.Text
+            sngW(6, 5) = 1 / sngW(5, 6)
+            lblW6_5.Text = Format(sngW(6, 5), "###0.00##")
+        Else
+            lblW6_5.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW5_7_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW5_7.LostFocus
+        'Called when the comparison value of Feature 5 against Feature 7 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW5_7.Text)) Then txtW5_7.Text = ""
+        If Not (txtW5_7.Text = "") Then
+            sngW(5, 7) = txtW5_7.Text
+            sngW(7, 5) = 1 / sngW(5, 7)
+            lblW7_5.Text = Format(sngW(7, 5), "###0.00##")
+        Else
+            lblW7_5.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW5_8_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW5_8.LostFocus
+        'Called when the comparison value of Feature 5 against Feature 8 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW5_8.Text)) Then txtW5_8.Text = ""
+        If Not (txtW5_8.Text = "") Then
+            sngW(5, 8) = txtW5_8.Text
+            sngW(8, 5) = 1 / sngW(5, 8)
+            lblW8_5.Text = Format(sngW(8, 5), "###0.00##")
+        Else
+            lblW8_5.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW5_9_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW5_9.LostFocus
+        'Called when the comparison value of Feature 5 against Feature 9 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW5_9.Text)) Then txtW5_9.Text = ""
+        If Not (txtW5_9.Text = "") Then
+            sngW(5, 9) = txtW5_9.Text
+            sngW(9, 5) = 1 / sngW(5, 9)
+            lblW9_5.Text = Format(sngW(9, 5), "###0.00##")
+        Else
+            lblW9_5.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW5_10_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW5_10.LostFocus
+        'Called when the comparison value of Feature 5 against Feature 10 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW5_10.Text)) Then txtW5_10.Text = ""
+        If Not (txtW5_10.Text = "") Then
+            sngW(5, 10) = txtW5_10.Text
+            sngW(10, 5) = 1 / sngW(5, 10)
+            lblW10_5.Text = Format(sngW(10, 5), "###0.00##")
+        Else
+            lblW10_5.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW6_7_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW6_7.LostFocus
+        'Called when the comparison value of Feature 6 against Feature 7 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW6_7.Text)) Then txtW6_7.Text = ""
+        If Not (txtW6_7.Text = "") Then
+            sngW(6, 7) = txtW6_7.Text
+            sngW(7, 6) = 1 / sngW(6, 7)
+            lblW7_6.Text = Format(sngW(7, 6), "###0.00##")
+        Else
+            lblW7_6.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW6_8_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW6_8.LostFocus
+        'Called when the comparison value of Feature 6 against Feature 8 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW6_8.Text)) Then txtW6_8.Text = ""
+        If Not (txtW6_8.Text = "") Then
+            sngW(6, 8) = txtW6_8.Text
+            sngW(8, 6) = 1 / sngW(6, 8)
+            lblW8_6.Text = Format(sngW(8, 6), "###0.00##")
+        Else
+            lblW8_6.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW6_9_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW6_9.LostFocus
+        'Called when the comparison value of Feature 6 against Feature 9 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW6_9.Text)) Then txtW6_9.Text = ""
+        If Not (txtW6_9.Text = "") Then
+            sngW(6, 9) = txtW6_9.Text
+            sngW(9, 6) = 1 / sngW(6, 9)
+            lblW9_6.Text = Format(sngW(9, 6), "###0.00##")
+        Else
+            lblW9_6.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW6_10_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW6_10.LostFocus
+        'Called when the comparison value of Feature 6 against Feature 10 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW6_10.Text)) Then txtW6_10.Text = ""
+        If Not (txtW6_10.Text = "") Then
+            sngW(6, 10) = txtW6_10.Text
+            sngW(10, 6) = 1 / sngW(6, 10)
+            lblW10_6.Text = Format(sngW(10, 6), "###0.00##")
+        Else
+            lblW10_6.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW7_8_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW7_8.LostFocus
+        'Called when the comparison value of Feature 7 against Feature 8 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW7_8.Text)) Then txtW7_8.Text = ""
+        If Not (txtW7_8.Text = "") Then
+            sngW(7, 8) = txtW7_8.Text
+            sngW(8, 7) = 1 / sngW(7, 8)
+            lblW8_7.Text = Format(sngW(8, 7), "###0.00##")
+        Else
+            lblW8_7.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW7_9_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW7_9.LostFocus
+        'Called when the comparison value of Feature 7 against Feature 9 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW7_9.Text)) Then txtW7_9.Text = ""
+        If Not (txtW7_9.Text = "") Then
+            sngW(7, 9) = txtW7_9.Text
+            sngW(9, 7) = 1 / sngW(7, 9)
+            lblW9_7.Text = Format(sngW(9, 7), "###0.00##")
+        Else
+            lblW9_7.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW7_10_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW7_10.LostFocus
+        'Called when the comparison value of Feature 7 against Feature 10 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW7_10.Text)) Then txtW7_10.Text = ""
+        If Not (txtW7_10.Text = "") Then
+            sngW(7, 10) = txtW7_10.Text
+            sngW(10, 7) = 1 / sngW(7, 10)
+            lblW10_7.Text = Format(sngW(10, 7), "###0.00##")
+        Else
+            lblW10_7.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW8_9_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW8_9.LostFocus
+        'Called when the comparison value of Feature 8 against Feature 9 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW8_9.Text)) Then txtW8_9.Text = ""
+        If Not (txtW8_9.Text = "") Then
+            sngW(8, 9) = txtW8_9.Text
+            sngW(9, 8) = 1 / sngW(8, 9)
+            lblW9_8.Text = Format(sngW(9, 8), "###0.00##")
+        Else
+            lblW9_8.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW8_10_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW8_10.LostFocus
+        'Called when the comparison value of Feature 8 against Feature 10 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW8_10.Text)) Then txtW8_10.Text = ""
+        If Not (txtW8_10.Text = "") Then
+            sngW(8, 10) = txtW8_10.Text
+            sngW(10, 8) = 1 / sngW(8, 10)
+            lblW10_8.Text = Format(sngW(10, 8), "###0.00##")
+        Else
+            lblW10_8.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW9_10_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW9_10.LostFocus
+        'Called when the comparison value of Feature 9 against Feature 10 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW9_10.Text)) Then txtW9_10.Text = ""
+        If Not (txtW9_10.Text = "") Then
+            sngW(9, 10) = txtW9_10.Text
+            sngW(10, 9) = 1 / sngW(9, 10)
+            lblW10_9.Text = Format(sngW(10, 9), "###0.00##")
+        Else
+            lblW10_9.Text = ""
+        End If
+    End Sub
+
+    Private Sub mnuFileOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFileOpen.Click
+        'Called when the File - Open Menu item is clicked
+        'Purpose is to open a previously saved AHP file
+
+        Dim objStreamReader As System.IO.StreamReader
+
+        ' Cleared before the dialog so it opens with no name. If the user cancels, strFileName
+        ' stays empty and later save dialogs start blank as well.
+        strFileName = ""
+
+        With OpenFileDialog1
+            'Set values in common dialog control to filter for .AHP files with a default of all files
+            .Filter = "AHP files (*.ahp)|*.ahp|All files (*.*)|*.*"
+            .FilterIndex = 1
+            .Title = "Open File"
+            .FileName = strFileName
+
+        End With
+
+        'If the user picks Ok then open the data file
+        If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            'Set form title to include this file name
+            Me.Text = "AHP - Pairwise comparison matrix (" & OpenFileDialog1.FileName & ")"
+
+            Call InitializeValues()
+
+            ' All ten slots are reset whatever the new intF is. Names and values from a previously
+            ' loaded larger matrix therefore cannot survive into a smaller one. This reset has to
+            ' come before reading, because the file never supplies the lower cells.
+            For i = 1 To 10
+                strF(i) = ""
+                For j = 1 To 10
+                    'Initialize each element as zero
+                    sngW(i, j) = 0
+                Next j
+                'Set principal diagonal to 1
+                sngW(i, i) = 1
+            Next i
+
+            Call InitializeForm()
+
+            ' The opened path is kept in strFileName so that Save As and Export offer it as the
+            ' default name.
+            strFileName = OpenFileDialog1.FileName
+            'Open the file selected by the common dialog control
+            objStreamReader = New System.IO.StreamReader(strFileName)
+
+            ' Read Files data.
+
+            'Read number of features
+            txtFileIn = objStreamReader.ReadLine
+
+            ' The first line must convert to a whole number of features. Non-numeric text makes
+            ' this implicit conversion throw InvalidCastException. The layout expected is the one
+            ' Save As writes: the count, then intF names, then the upper-triangle values.
+            intF = txtFileIn
+            For i = 1 To intF
+                'Read each feature name
+                txtFileIn = objStreamReader.ReadLine
+                strF(i) = txtFileIn
+            Next i
+
+            'Store the values above the principal diagonal into the 2d array
+            For i = 1 To intF - 1
+                ' The file holds only the cells above the diagonal, row by row: sngW(1, 2) to
+                ' sngW(1, n), then sngW(2, 3) onward. That is n(n-1)/2 values, six for four
+                ' features. Cells below the diagonal keep the zero set by the reset loop.
+                For j = i + 1 To intF
+                    txtFileIn = objStreamReader.ReadLine
+                    sngW(i, j) = txtFileIn
+                Next j
+            Next i
+
+            'Close the file
+            objStreamReader.Close()
+            objStreamReader = Nothing
+
+
+            'Initialize text boxes
+            txtFeature1.Text = strF(1)
+            ' All ten name boxes are filled, not just the first intF. Slots past intF hold the
+            ' empty string from the reset loop, which blanks their boxes.
+            txtFeature2.Text = strF(2)
+            txtFeature3.Text = strF(3)
+            txtFeature4.Text = strF(4)
+            txtFeature5.Text = strF(5)
+            txtFeature6.Text = strF(6)
+            txtFeature7.Text = strF(7)
+            txtFeature8.Text = strF(8)
+            txtFeature9.Text = strF(9)
+            txtFeature10.Text = strF(10)
+
+            Call VisibleLabelBoxesFeature1()
+            Call VisibleLabelBoxesFeature2()
+            Call VisibleLabelBoxesFeature3()
+            Call VisibleLabelBoxesFeature4()
+            Call VisibleLabelBoxesFeature5()
+            Call VisibleLabelBoxesFeature6()
+            Call VisibleLabelBoxesFeature7()
+            Call VisibleLabelBoxesFeature8()
+            Call VisibleLabelBoxesFeature9()
+            Call VisibleLabelBoxesFeature10()
+            Call FillingTextBoxesAndLabels()
+            ' Results are recalculated right after loading and before printing, so the shown
+            ' weights match the opened file without any edit.
+            Call CalculateResults()
+            Call PrintingResults()
+
+        End If
+
+
+    End Sub
+
+    Private Sub mnuFileExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFileExport.Click
+        'Called when the File - Export menu item is clicked
+        'Purpose is to export the pairwise comparison matrix and the AHP results to a Text file
+
+
+        Dim objStreamWriter As System.IO.StreamWriter
+        Dim strVal As String
+        strVal = ""
+        'First part of file to be exported
+        strVal = "Results from AHP v 2.0" & vbCrLf & vbCrLf & "Number of Features: "
+        ' txtFileOut is rebuilt from the start here, as in Save As, so neither output carries text
+        ' left over by the other.
+        txtFileOut = strVal
+        strVal = intF
+        ' The count follows a tab, so it lands in the second column when the report is opened as
+        ' tab-separated data.
+        txtFileOut = txtFileOut & vbTab & strVal & vbCrLf & vbCrLf
+        txtFileOut = txtFileOut & "Pairwise comparison matrix" & vbTab & "Feature"
+        For i = 1 To intF
+            txtFileOut = txtFileOut & vbTab & strF(i)
+        Next i
+        txtFileOut = txtFileOut & vbCrLf
+        'Exports the pair wise comparison matrix
+        For j = 1 To intF
+            strVal = j
+            txtFileOut = txtFileOut & strVal & vbTab & strF(j)
+            For i = 1 To intF
+                ' Values are written unformatted in the current culture's format. For example, 1/3
+                ' held as a Single appears as 0.3333333, not the rounded 0.3333 of the on-screen
+                ' label.
+                strVal = sngW(i, j)
+                txtFileOut = txtFileOut & vbTab & strVal
+            Next i
+            txtFileOut = txtFileOut & vbCrLf
+        Next j
+        'Prepares the text file to be exported
+        txtFileOut = txtFileOut & vbCrLf
+        txtFileOut = txtFileOut & "Results - Relative weights in feature order" & vbTab & "Feature" & vbTab & "Weight" & vbCrLf
+        'Exports the relative weights in original feature order
+        For i = 1 To intF
+            strVal = i
+            txtFileOut = txtFileOut & strVal & vbTab & strF(i) & vbTab
+            strVal = dblWR(i)
+            txtFileOut = txtFileOut & strVal & vbCrLf
+        Next i
+        txtFileOut = txtFileOut & vbCrLf
+        'Prepares text file to be exported
+        txtFileOut = txtFileOut & "Results - Relative weights in weight order" & vbTab & "Feature" & vbTab & "Weight" & vbCrLf
+        'Exports the relative weights in ranked feature order
+        For i = intF To 1 Step -1
+            strVal = i
+            txtFileOut = txtFileOut & strVal & vbTab & strRank(i) & vbTab
+            strVal = dblRankWeight(i)
+            txtFileOut = txtFileOut & strVal & vbCrLf
+        Next i
+        txtFileOut = txtFileOut & vbCrLf
+        strVal = dblConsistencyRatio
+        txtFileOut = txtFileOut & "Consistency Ratio = " & vbTab & strVal
+        'Prepares common dialog control to allow the user to pick and existing file to
+        'overwrite or else enter a new text file name. The common dialog control will
+        'show only txt files with a default of all file types.
+        With SaveFileDialog1
+            .DefaultExt = "txt"
+            .FileName = strFileName
+            .Filter = "Text files (*.txt)|*.txt|All files (*.*)|*.*"
+            .FilterIndex = 1
+            .OverwritePrompt = True
+            .Title = "Export File"
+        End With
+
+        'If the dialog is used then open the file for writing with this filename
+        If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+
+            ' After an export, strFileName points at the .txt report, so a later Save As proposes
+            ' that name rather than the .ahp file.
+            strFileName = SaveFileDialog1.FileName
+
+            ' False means an existing file is replaced, not appended to. The dialog's overwrite
+            ' prompt is the only confirmation.
+            objStreamWriter = New System.IO.StreamWriter(strFileName, False)
+
+            objStreamWriter.Write(txtFileOut)
+
+            objStreamWriter.Close()
+
+            objStreamWriter = Nothing
+
+        End If
+
+    End Sub
+
+    Private Sub mnuFileSaveAs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuFileSaveAs.Click
+        'Called when the file - save as menu item is clicked
+        'Purpose is to save the pairwise comparison matrix through a common dialog
+        'control to allow the user to enter a name of a file or else choose to 
+        'overwrite an old file name.
+        Dim strVal As String
+        strVal = ""
+        'Prepares the pairwise comparison matrix
+        strVal = intF
+        txtFileOut = strVal
+        For i = 1 To intF
+            ' Lines are separated by vbLf alone, with none after the last value. ReadLine treats a
+            ' bare line feed as a line end, so Open reads the lines back in this order. Four
+            ' features give 1 + 4 + 6 = 11 lines.
+            txtFileOut = txtFileOut & vbLf & strF(i)
+        Next i
+        For i = 1 To intF - 1
+            For j = i + 1 To intF
+                ' Only cells above the diagonal are saved. Numbers are written in the current
+                ' culture's format, the same format the implicit conversions in Open use when
+                ' reading them back.
+                strVal = sngW(i, j)
+                txtFileOut = txtFileOut & vbLf & strVal
+            Next j
+        Next i
+        'Calls the subroutine that saves the pairwise comparison matrix to the .ahp file.
+        Call SaveFileDialog()
+
+    End Sub
+
+    ''' <summary>
+    ''' Writes whatever txtFileOut already holds, so the caller must build the .ahp text first, as
+    ''' Save As does. The check for an existing file is done by the dialog through OverwritePrompt.
+    ''' </summary>
+    Public Sub SaveFileDialog()
+        'Called when saving the pairwise comparison matrix
+        'Purpose is to save an existing pairwise comparison matrix or to prepare the
+        'common dialog control to enter a name for a file. It also checks whether the file
+        'already exists before overwriting it.
+        Dim objStreamWriter As System.IO.StreamWriter
+
+        With SaveFileDialog1
+            .DefaultExt = "ahp"
+            .FileName = strFileName
+            .Filter = "AHP files (*.ahp)|*.ahp|All files (*.*)|*.*"
+            .FilterIndex = 1
+            .OverwritePrompt = True
+            .Title = "Save File"
+        End With
+
+        ' On cancel nothing is written, and strFileName and the form title keep their old values.
+        If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+
+            strFileName = SaveFileDialog1.FileName
+
+            ' False replaces the whole file, so no values from an earlier, larger matrix remain at
+            ' its end.
+            objStreamWriter = New System.IO.StreamWriter(strFileName, False)
+
+
+            objStreamWriter.Write(txtFileOut)
+
+            objStreamWriter.Close()
+
+            objStreamWriter = Nothing
+
+            ' The title changes only after the write has completed.
+            Me.Text = "AHP - Pairwise comparison matrix (" & SaveFileDialog1.FileName & ")"
+        End If
+    End Sub
+
+End Class
