@@ -71,6 +71,37 @@ Public Module AHPpriorities
 
     End Function
 
+    Public Function Squareit(ByVal intNumberofRows As Integer, ByVal intNumberofColumns As Integer, ByVal DoubleArray(,) As Double) As Double(,) 'Kvadrera matrisen
+        Dim I, J, K As Integer
+        Dim SquaredArray(intNumberofRows - 1, intNumberofColumns - 1) As Double
+
+        ' Element (I, J) of the square is row I of the matrix times its column J.
+        For I = 0 To intNumberofRows - 1
+            For J = 0 To intNumberofColumns - 1
+                For K = 0 To intNumberofColumns - 1
+                    SquaredArray(I, J) += DoubleArray(I, K) * DoubleArray(K, J)
+                Next
+            Next
+        Next
+
+        Return SquaredArray
+
+    End Function
+
+    Public Function GetRowTotals(ByVal DoubleArray(,) As Double) As Double() 'Summa per rad
+        Dim I, J As Integer
+        Dim RowTotals(DoubleArray.GetUpperBound(0)) As Double
+
+        For I = 0 To DoubleArray.GetUpperBound(0)
+            For J = 0 To DoubleArray.GetUpperBound(1)
+                RowTotals(I) += DoubleArray(I, J)
+            Next
+        Next
+
+        Return RowTotals
+
+    End Function
+
 #End Region
 
 End Module
