@@ -2,6 +2,412 @@ Partial Public Class Form_AHP
 
     Inherits System.Windows.Forms.Form
 
+    Private Sub txtFeature1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFeature1.LostFocus
+        'Called when the name of Feature 1 is changed
+        'Purpose is to store the name and show or hide the part of the matrix for Feature 1
+        strF(1) = txtFeature1.Text
+        Call VisibleLabelBoxesFeature1()
+    End Sub
+
+    Private Sub txtFeature2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFeature2.LostFocus
+        'Called when the name of Feature 2 is changed
+        'Purpose is to store the name and show or hide the part of the matrix for Feature 2
+        strF(2) = txtFeature2.Text
+        Call VisibleLabelBoxesFeature2()
+    End Sub
+
+    Private Sub txtFeature3_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFeature3.LostFocus
+        'Called when the name of Feature 3 is changed
+        'Purpose is to store the name and show or hide the part of the matrix for Feature 3
+        strF(3) = txtFeature3.Text
+        Call VisibleLabelBoxesFeature3()
+    End Sub
+
+    Private Sub txtFeature4_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFeature4.LostFocus
+        'Called when the name of Feature 4 is changed
+        'Purpose is to store the name and show or hide the part of the matrix for Feature 4
+        strF(4) = txtFeature4.Text
+        Call VisibleLabelBoxesFeature4()
+    End Sub
+
+    Private Sub txtFeature5_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFeature5.LostFocus
+        'Called when the name of Feature 5 is changed
+        'Purpose is to store the name and show or hide the part of the matrix for Feature 5
+        strF(5) = txtFeature5.Text
+        Call VisibleLabelBoxesFeature5()
+    End Sub
+
+    Private Sub txtFeature6_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFeature6.LostFocus
+        'Called when the name of Feature 6 is changed
+        'Purpose is to store the name and show or hide the part of the matrix for Feature 6
+        strF(6) = txtFeature6.Text
+        Call VisibleLabelBoxesFeature6()
+    End Sub
+
+    Private Sub txtFeature7_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFeature7.LostFocus
+        'Called when the name of Feature 7 is changed
+        'Purpose is to store the name and show or hide the part of the matrix for Feature 7
+        strF(7) = txtFeature7.Text
+        Call VisibleLabelBoxesFeature7()
+    End Sub
+
+    Private Sub txtFeature8_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFeature8.LostFocus
+        'Called when the name of Feature 8 is changed
+        'Purpose is to store the name and show or hide the part of the matrix for Feature 8
+        strF(8) = txtFeature8.Text
+        Call VisibleLabelBoxesFeature8()
+    End Sub
+
+    Private Sub txtFeature9_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFeature9.LostFocus
+        'Called when the name of Feature 9 is changed
+        'Purpose is to store the name and show or hide the part of the matrix for Feature 9
+        strF(9) = txtFeature9.Text
+        Call VisibleLabelBoxesFeature9()
+    End Sub
+
+    Private Sub txtFeature10_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFeature10.LostFocus
+        'Called when the name of Feature 10 is changed
+        'Purpose is to store the name and show or hide the part of the matrix for Feature 10
+        strF(10) = txtFeature10.Text
+        Call VisibleLabelBoxesFeature10()
+    End Sub
+
+    ''' <summary>
+    ''' Shows the column of a named feature and hides it for a blank name. Hiding keeps the entered
+    ''' weights, so they come back when the name is entered again.
+    ''' </summary>
+    Public Sub VisibleLabelBoxesFeature1()
+        'Shows the column head, the diagonal, the weight boxes and the reciprocal labels of Feature 1
+        lblFeat1.Text = strF(1)
+        lbldiag1.Visible = (strF(1) <> "")
+    End Sub
+
+    Public Sub VisibleLabelBoxesFeature2()
+        'Shows the column head, the diagonal, the weight boxes and the reciprocal labels of Feature 2
+        lblFeat2.Text = strF(2)
+        lbldiag2.Visible = (strF(2) <> "")
+        txtW1_2.Visible = lbldiag2.Visible
+        lblW2_1.Visible = lbldiag2.Visible
+    End Sub
+
+    Public Sub VisibleLabelBoxesFeature3()
+        'Shows the column head, the diagonal, the weight boxes and the reciprocal labels of Feature 3
+        lblFeat3.Text = strF(3)
+        lbldiag3.Visible = (strF(3) <> "")
+        txtW1_3.Visible = lbldiag3.Visible
+        txtW2_3.Visible = lbldiag3.Visible
+        lblW3_1.Visible = lbldiag3.Visible
+        lblW3_2.Visible = lbldiag3.Visible
+    End Sub
+
+    Public Sub VisibleLabelBoxesFeature4()
+        'Shows the column head, the diagonal, the weight boxes and the reciprocal labels of Feature 4
+        lblFeat4.Text = strF(4)
+        lbldiag4.Visible = (strF(4) <> "")
+        txtW1_4.Visible = lbldiag4.Visible
+        txtW2_4.Visible = lbldiag4.Visible
+        txtW3_4.Visible = lbldiag4.Visible
+        lblW4_1.Visible = lbldiag4.Visible
+        lblW4_2.Visible = lbldiag4.Visible
+        lblW4_3.Visible = lbldiag4.Visible
+    End Sub
+
+    Public Sub VisibleLabelBoxesFeature5()
+        'Shows the column head, the diagonal, the weight boxes and the reciprocal labels of Feature 5
+        lblFeat5.Text = strF(5)
+        lbldiag5.Visible = (strF(5) <> "")
+        txtW1_5.Visible = lbldiag5.Visible
+        txtW2_5.Visible = lbldiag5.Visible
+        txtW3_5.Visible = lbldiag5.Visible
+        txtW4_5.Visible = lbldiag5.Visible
+        lblW5_1.Visible = lbldiag5.Visible
+        lblW5_2.Visible = lbldiag5.Visible
+        lblW5_3.Visible = lbldiag5.Visible
+        lblW5_4.Visible = lbldiag5.Visible
+    End Sub
+
+    Public Sub VisibleLabelBoxesFeature6()
+        'Shows the column head, the diagonal, the weight boxes and the reciprocal labels of Feature 6
+        lblFeat6.Text = strF(6)
+        lbldiag6.Visible = (strF(6) <> "")
+        txtW1_6.Visible = lbldiag6.Visible
+        txtW2_6.Visible = lbldiag6.Visible
+        txtW3_6.Visible = lbldiag6.Visible
+        txtW4_6.Visible = lbldiag6.Visible
+        txtW5_6.Visible = lbldiag6.Visible
+        lblW6_1.Visible = lbldiag6.Visible
+        lblW6_2.Visible = lbldiag6.Visible
+        lblW6_3.Visible = lbldiag6.Visible
+        lblW6_4.Visible = lbldiag6.Visible
+        lblW6_5.Visible = lbldiag6.Visible
+    End Sub
+
+    Public Sub VisibleLabelBoxesFeature7()
+        'Shows the column head, the diagonal, the weight boxes and the reciprocal labels of Feature 7
+        lblFeat7.Text = strF(7)
+        lbldiag7.Visible = (strF(7) <> "")
+        txtW1_7.Visible = lbldiag7.Visible
+        txtW2_7.Visible = lbldiag7.Visible
+        txtW3_7.Visible = lbldiag7.Visible
+        txtW4_7.Visible = lbldiag7.Visible
+        txtW5_7.Visible = lbldiag7.Visible
+        txtW6_7.Visible = lbldiag7.Visible
+        lblW7_1.Visible = lbldiag7.Visible
+        lblW7_2.Visible = lbldiag7.Visible
+        lblW7_3.Visible = lbldiag7.Visible
+        lblW7_4.Visible = lbldiag7.Visible
+        lblW7_5.Visible = lbldiag7.Visible
+        lblW7_6.Visible = lbldiag7.Visible
+    End Sub
+
+    Public Sub VisibleLabelBoxesFeature8()
+        'Shows the column head, the diagonal, the weight boxes and the reciprocal labels of Feature 8
+        lblFeat8.Text = strF(8)
+        lbldiag8.Visible = (strF(8) <> "")
+        txtW1_8.Visible = lbldiag8.Visible
+        txtW2_8.Visible = lbldiag8.Visible
+        txtW3_8.Visible = lbldiag8.Visible
+        txtW4_8.Visible = lbldiag8.Visible
+        txtW5_8.Visible = lbldiag8.Visible
+        txtW6_8.Visible = lbldiag8.Visible
+        txtW7_8.Visible = lbldiag8.Visible
+        lblW8_1.Visible = lbldiag8.Visible
+        lblW8_2.Visible = lbldiag8.Visible
+        lblW8_3.Visible = lbldiag8.Visible
+        lblW8_4.Visible = lbldiag8.Visible
+        lblW8_5.Visible = lbldiag8.Visible
+        lblW8_6.Visible = lbldiag8.Visible
+        lblW8_7.Visible = lbldiag8.Visible
+    End Sub
+
+    Public Sub VisibleLabelBoxesFeature9()
+        'Shows the column head, the diagonal, the weight boxes and the reciprocal labels of Feature 9
+        lblFeat9.Text = strF(9)
+        lbldiag9.Visible = (strF(9) <> "")
+        txtW1_9.Visible = lbldiag9.Visible
+        txtW2_9.Visible = lbldiag9.Visible
+        txtW3_9.Visible = lbldiag9.Visible
+        txtW4_9.Visible = lbldiag9.Visible
+        txtW5_9.Visible = lbldiag9.Visible
+        txtW6_9.Visible = lbldiag9.Visible
+        txtW7_9.Visible = lbldiag9.Visible
+        txtW8_9.Visible = lbldiag9.Visible
+        lblW9_1.Visible = lbldiag9.Visible
+        lblW9_2.Visible = lbldiag9.Visible
+        lblW9_3.Visible = lbldiag9.Visible
+        lblW9_4.Visible = lbldiag9.Visible
+        lblW9_5.Visible = lbldiag9.Visible
+        lblW9_6.Visible = lbldiag9.Visible
+        lblW9_7.Visible = lbldiag9.Visible
+        lblW9_8.Visible = lbldiag9.Visible
+    End Sub
+
+    Public Sub VisibleLabelBoxesFeature10()
+        'Shows the column head, the diagonal, the weight boxes and the reciprocal labels of Feature 10
+        lblFeat10.Text = strF(10)
+        lbldiag10.Visible = (strF(10) <> "")
+        txtW1_10.Visible = lbldiag10.Visible
+        txtW2_10.Visible = lbldiag10.Visible
+        txtW3_10.Visible = lbldiag10.Visible
+        txtW4_10.Visible = lbldiag10.Visible
+        txtW5_10.Visible = lbldiag10.Visible
+        txtW6_10.Visible = lbldiag10.Visible
+        txtW7_10.Visible = lbldiag10.Visible
+        txtW8_10.Visible = lbldiag10.Visible
+        txtW9_10.Visible = lbldiag10.Visible
+        lblW10_1.Visible = lbldiag10.Visible
+        lblW10_2.Visible = lbldiag10.Visible
+        lblW10_3.Visible = lbldiag10.Visible
+        lblW10_4.Visible = lbldiag10.Visible
+        lblW10_5.Visible = lbldiag10.Visible
+        lblW10_6.Visible = lbldiag10.Visible
+        lblW10_7.Visible = lbldiag10.Visible
+        lblW10_8.Visible = lbldiag10.Visible
+        lblW10_9.Visible = lbldiag10.Visible
+    End Sub
+
+    Private Sub txtW1_2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW1_2.LostFocus
+        'Called when the comparison value of Feature 1 against Feature 2 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW1_2.Text)) Then txtW1_2.Text = ""
+        If Not (txtW1_2.Text = "") Then
+            sngW(1, 2) = txtW1_2.Text
+            sngW(2, 1) = 1 / sngW(1, 2)
+            lblW2_1.Text = Format(sngW(2, 1), "###0.00##")
+        Else
+            lblW2_1.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW1_3_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW1_3.LostFocus
+        'Called when the comparison value of Feature 1 against Feature 3 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW1_3.Text)) Then txtW1_3.Text = ""
+        If Not (txtW1_3.Text = "") Then
+            sngW(1, 3) = txtW1_3.Text
+            sngW(3, 1) = 1 / sngW(1, 3)
+            lblW3_1.Text = Format(sngW(3, 1), "###0.00##")
+        Else
+            lblW3_1.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW1_4_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW1_4.LostFocus
+        'Called when the comparison value of Feature 1 against Feature 4 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW1_4.Text)) Then txtW1_4.Text = ""
+        If Not (txtW1_4.Text = "") Then
+            sngW(1, 4) = txtW1_4.Text
+            sngW(4, 1) = 1 / sngW(1, 4)
+            lblW4_1.Text = Format(sngW(4, 1), "###0.00##")
+        Else
+            lblW4_1.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW1_5_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW1_5.LostFocus
+        'Called when the comparison value of Feature 1 against Feature 5 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW1_5.Text)) Then txtW1_5.Text = ""
+        If Not (txtW1_5.Text = "") Then
+            sngW(1, 5) = txtW1_5.Text
+            sngW(5, 1) = 1 / sngW(1, 5)
+            lblW5_1.Text = Format(sngW(5, 1), "###0.00##")
+        Else
+            lblW5_1.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW1_6_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW1_6.LostFocus
+        'Called when the comparison value of Feature 1 against Feature 6 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW1_6.Text)) Then txtW1_6.Text = ""
+        If Not (txtW1_6.Text = "") Then
+            sngW(1, 6) = txtW1_6.Text
+            sngW(6, 1) = 1 / sngW(1, 6)
+            lblW6_1.Text = Format(sngW(6, 1), "###0.00##")
+        Else
+            lblW6_1.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW1_7_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW1_7.LostFocus
+        'Called when the comparison value of Feature 1 against Feature 7 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW1_7.Text)) Then txtW1_7.Text = ""
+        If Not (txtW1_7.Text = "") Then
+            sngW(1, 7) = txtW1_7.Text
+            sngW(7, 1) = 1 / sngW(1, 7)
+            lblW7_1.Text = Format(sngW(7, 1), "###0.00##")
+        Else
+            lblW7_1.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW1_8_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW1_8.LostFocus
+        'Called when the comparison value of Feature 1 against Feature 8 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW1_8.Text)) Then txtW1_8.Text = ""
+        If Not (txtW1_8.Text = "") Then
+            sngW(1, 8) = txtW1_8.Text
+            sngW(8, 1) = 1 / sngW(1, 8)
+            lblW8_1.Text = Format(sngW(8, 1), "###0.00##")
+        Else
+            lblW8_1.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW1_9_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW1_9.LostFocus
+        'Called when the comparison value of Feature 1 against Feature 9 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW1_9.Text)) Then txtW1_9.Text = ""
+        If Not (txtW1_9.Text = "") Then
+            sngW(1, 9) = txtW1_9.Text
+            sngW(9, 1) = 1 / sngW(1, 9)
+            lblW9_1.Text = Format(sngW(9, 1), "###0.00##")
+        Else
+            lblW9_1.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW1_10_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW1_10.LostFocus
+        'Called when the comparison value of Feature 1 against Feature 10 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW1_10.Text)) Then txtW1_10.Text = ""
+        If Not (txtW1_10.Text = "") Then
+            sngW(1, 10) = txtW1_10.Text
+            sngW(10, 1) = 1 / sngW(1, 10)
+            lblW10_1.Text = Format(sngW(10, 1), "###0.00##")
+        Else
+            lblW10_1.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW2_3_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW2_3.LostFocus
+        'Called when the comparison value of Feature 2 against Feature 3 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW2_3.Text)) Then txtW2_3.Text = ""
+        If Not (txtW2_3.Text = "") Then
+            sngW(2, 3) = txtW2_3.Text
+            sngW(3, 2) = 1 / sngW(2, 3)
+            lblW3_2.Text = Format(sngW(3, 2), "###0.00##")
+        Else
+            lblW3_2.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW2_4_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW2_4.LostFocus
+        'Called when the comparison value of Feature 2 against Feature 4 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW2_4.Text)) Then txtW2_4.Text = ""
+        If Not (txtW2_4.Text = "") Then
+            sngW(2, 4) = txtW2_4.Text
+            sngW(4, 2) = 1 / sngW(2, 4)
+            lblW4_2.Text = Format(sngW(4, 2), "###0.00##")
+        Else
+            lblW4_2.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW2_5_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW2_5.LostFocus
+        'Called when the comparison value of Feature 2 against Feature 5 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW2_5.Text)) Then txtW2_5.Text = ""
+        If Not (txtW2_5.Text = "") Then
+            sngW(2, 5) = txtW2_5.Text
+            sngW(5, 2) = 1 / sngW(2, 5)
+            lblW5_2.Text = Format(sngW(5, 2), "###0.00##")
+        Else
+            lblW5_2.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW2_6_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW2_6.LostFocus
+        'Called when the comparison value of Feature 2 against Feature 6 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW2_6.Text)) Then txtW2_6.Text = ""
+        If Not (txtW2_6.Text = "") Then
+            sngW(2, 6) = txtW2_6.Text
+            sngW(6, 2) = 1 / sngW(2, 6)
+            lblW6_2.Text = Format(sngW(6, 2), "###0.00##")
+        Else
+            lblW6_2.Text = ""
+        End If
+    End Sub
+
+    Private Sub txtW2_7_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW2_7.LostFocus
+        'Called when the comparison value of Feature 2 against Feature 7 is changed
+        'Purpose is to either reject improper input or store the value and its reciprocal
+        If Not (IsNumeric(txtW2_7.Text)) Then txtW2_7.Text = ""
+        If Not (txtW2_7.Text = "") Then
+            sngW(2, 7) = txtW2_7.Text
+            sngW(7, 2) = 1 / sngW(2, 7)
+            lblW7_2.Text = Format(sngW(7, 2), "###0.00##")
+        Else
+            lblW7_2.Text = ""
+        End If
+    End Sub
+
     ''' <summary>
     ''' Runs only when focus leaves the box, so a typed value is not stored until then. Entering 4
     ''' here stores 4 at (2, 8) and 0.25 at (8, 2). Every txtW handler below does the same for its
