@@ -228,5 +228,57 @@ Partial Public Class Form_AHP
     End Sub
 
 
+    ''' <summary>
+    ''' Shows the results of CalculateResults: the weights in feature order and in rank order, the
+    ''' consistency ratio with its check, and warnings for negative values and empty weight boxes.
+    ''' </summary>
+    ''' <remarks>strRank and dblRankWeight are sorted by ascending weight, so the heaviest feature is at intF.</remarks>
+    Public Sub PrintingResults()
+
+        ' Weights in feature order, with four decimals as in the help's figures.
+        For i = 1 To intF
+            GroupBox1.Controls("lblFeature" & i).Text = strF(i)
+            GroupBox1.Controls("lblWR" & i).Text = Format(dblWR(i), "0.0000")
+            strRank(i) = strF(i)
+            dblRankWeight(i) = dblWR(i)
+        Next
+
+        ' Weights in rank order, shown from the heaviest down.
+        Array.Sort(dblRankWeight, strRank, 1, intF)
+        For i = 1 To intF
+            GroupBox2.Controls("lblRank" & i).Text = strRank(intF + 1 - i) & "   " & Format(dblRankWeight(intF + 1 - i), "0.0000")
+        Next
+
+        ' The random index is zero for fewer than three features, and the ratio is then Infinity or NaN.
+        lblConsistencyCheck.Text = ""
+        lblConsistencyCheck2.Text = ""
+        If dblRandomIndex(intF) = 0 Then
+            lblConsistencyRatio.Text = "-"
+            lblConsistencyCheck2.Text = "No consistency ratio can be given for fewer than three features."
+        Else
+            lblConsistencyRatio.Text = Format(dblConsistencyRatio, "0.0000")
+            If dblConsistencyRatio < 0.1 Then
+                lblConsistencyCheck.Text = "OK (less than 0.1)"
+            Else
+                lblConsistencyCheck2.Text = "The consistency ratio is too high (0.1 or more). Please revise the pairwise weights."
+            End If
+        End If
+
+        ' flagga1: a negative weight, flagga2: an empty weight box, among the first intF features.
+        flagga1 = False
+        flagga2 = False
+        For i = 1 To intF
+            For j = 1 To intF
+                If sngW(i, j) < 0 Then flagga1 = True
+                If i < j AndAlso Me.Controls("txtW" & i & "_" & j).Text = "" Then flagga2 = True
+            Next
+        Next
+        lblFlagga.Text = ""
+        If flagga1 Then lblFlagga.Text = "Warning: negative weights are entered." & vbCrLf
+        If flagga2 Then lblFlagga.Text &= "Warning: there are empty weight boxes."
+
+    End Sub
+
+
 #End Region
 End Class
