@@ -86,144 +86,144 @@ Partial Public Class Form_AHP
         'Shows the column head, the diagonal, the weight boxes and the reciprocal labels of Feature 2
         lblFeat2.Text = strF(2)
         lbldiag2.Visible = (strF(2) <> "")
-        txtW1_2.Visible = lbldiag2.Visible
-        lblW2_1.Visible = lbldiag2.Visible
+        txtW1_2.Visible = (strF(2) <> "")
+        lblW2_1.Visible = (strF(2) <> "")
     End Sub
 
     Public Sub VisibleLabelBoxesFeature3()
         'Shows the column head, the diagonal, the weight boxes and the reciprocal labels of Feature 3
         lblFeat3.Text = strF(3)
         lbldiag3.Visible = (strF(3) <> "")
-        txtW1_3.Visible = lbldiag3.Visible
-        txtW2_3.Visible = lbldiag3.Visible
-        lblW3_1.Visible = lbldiag3.Visible
-        lblW3_2.Visible = lbldiag3.Visible
+        txtW1_3.Visible = (strF(3) <> "")
+        txtW2_3.Visible = (strF(3) <> "")
+        lblW3_1.Visible = (strF(3) <> "")
+        lblW3_2.Visible = (strF(3) <> "")
     End Sub
 
     Public Sub VisibleLabelBoxesFeature4()
         'Shows the column head, the diagonal, the weight boxes and the reciprocal labels of Feature 4
         lblFeat4.Text = strF(4)
         lbldiag4.Visible = (strF(4) <> "")
-        txtW1_4.Visible = lbldiag4.Visible
-        txtW2_4.Visible = lbldiag4.Visible
-        txtW3_4.Visible = lbldiag4.Visible
-        lblW4_1.Visible = lbldiag4.Visible
-        lblW4_2.Visible = lbldiag4.Visible
-        lblW4_3.Visible = lbldiag4.Visible
+        txtW1_4.Visible = (strF(4) <> "")
+        txtW2_4.Visible = (strF(4) <> "")
+        txtW3_4.Visible = (strF(4) <> "")
+        lblW4_1.Visible = (strF(4) <> "")
+        lblW4_2.Visible = (strF(4) <> "")
+        lblW4_3.Visible = (strF(4) <> "")
     End Sub
 
     Public Sub VisibleLabelBoxesFeature5()
         'Shows the column head, the diagonal, the weight boxes and the reciprocal labels of Feature 5
         lblFeat5.Text = strF(5)
         lbldiag5.Visible = (strF(5) <> "")
-        txtW1_5.Visible = lbldiag5.Visible
-        txtW2_5.Visible = lbldiag5.Visible
-        txtW3_5.Visible = lbldiag5.Visible
-        txtW4_5.Visible = lbldiag5.Visible
-        lblW5_1.Visible = lbldiag5.Visible
-        lblW5_2.Visible = lbldiag5.Visible
-        lblW5_3.Visible = lbldiag5.Visible
-        lblW5_4.Visible = lbldiag5.Visible
+        txtW1_5.Visible = (strF(5) <> "")
+        txtW2_5.Visible = (strF(5) <> "")
+        txtW3_5.Visible = (strF(5) <> "")
+        txtW4_5.Visible = (strF(5) <> "")
+        lblW5_1.Visible = (strF(5) <> "")
+        lblW5_2.Visible = (strF(5) <> "")
+        lblW5_3.Visible = (strF(5) <> "")
+        lblW5_4.Visible = (strF(5) <> "")
     End Sub
 
     Public Sub VisibleLabelBoxesFeature6()
         'Shows the column head, the diagonal, the weight boxes and the reciprocal labels of Feature 6
         lblFeat6.Text = strF(6)
         lbldiag6.Visible = (strF(6) <> "")
-        txtW1_6.Visible = lbldiag6.Visible
-        txtW2_6.Visible = lbldiag6.Visible
-        txtW3_6.Visible = lbldiag6.Visible
-        txtW4_6.Visible = lbldiag6.Visible
-        txtW5_6.Visible = lbldiag6.Visible
-        lblW6_1.Visible = lbldiag6.Visible
-        lblW6_2.Visible = lbldiag6.Visible
-        lblW6_3.Visible = lbldiag6.Visible
-        lblW6_4.Visible = lbldiag6.Visible
-        lblW6_5.Visible = lbldiag6.Visible
+        txtW1_6.Visible = (strF(6) <> "")
+        txtW2_6.Visible = (strF(6) <> "")
+        txtW3_6.Visible = (strF(6) <> "")
+        txtW4_6.Visible = (strF(6) <> "")
+        txtW5_6.Visible = (strF(6) <> "")
+        lblW6_1.Visible = (strF(6) <> "")
+        lblW6_2.Visible = (strF(6) <> "")
+        lblW6_3.Visible = (strF(6) <> "")
+        lblW6_4.Visible = (strF(6) <> "")
+        lblW6_5.Visible = (strF(6) <> "")
     End Sub
 
     Public Sub VisibleLabelBoxesFeature7()
         'Shows the column head, the diagonal, the weight boxes and the reciprocal labels of Feature 7
         lblFeat7.Text = strF(7)
         lbldiag7.Visible = (strF(7) <> "")
-        txtW1_7.Visible = lbldiag7.Visible
-        txtW2_7.Visible = lbldiag7.Visible
-        txtW3_7.Visible = lbldiag7.Visible
-        txtW4_7.Visible = lbldiag7.Visible
-        txtW5_7.Visible = lbldiag7.Visible
-        txtW6_7.Visible = lbldiag7.Visible
-        lblW7_1.Visible = lbldiag7.Visible
-        lblW7_2.Visible = lbldiag7.Visible
-        lblW7_3.Visible = lbldiag7.Visible
-        lblW7_4.Visible = lbldiag7.Visible
-        lblW7_5.Visible = lbldiag7.Visible
-        lblW7_6.Visible = lbldiag7.Visible
+        txtW1_7.Visible = (strF(7) <> "")
+        txtW2_7.Visible = (strF(7) <> "")
+        txtW3_7.Visible = (strF(7) <> "")
+        txtW4_7.Visible = (strF(7) <> "")
+        txtW5_7.Visible = (strF(7) <> "")
+        txtW6_7.Visible = (strF(7) <> "")
+        lblW7_1.Visible = (strF(7) <> "")
+        lblW7_2.Visible = (strF(7) <> "")
+        lblW7_3.Visible = (strF(7) <> "")
+        lblW7_4.Visible = (strF(7) <> "")
+        lblW7_5.Visible = (strF(7) <> "")
+        lblW7_6.Visible = (strF(7) <> "")
     End Sub
 
     Public Sub VisibleLabelBoxesFeature8()
         'Shows the column head, the diagonal, the weight boxes and the reciprocal labels of Feature 8
         lblFeat8.Text = strF(8)
         lbldiag8.Visible = (strF(8) <> "")
-        txtW1_8.Visible = lbldiag8.Visible
-        txtW2_8.Visible = lbldiag8.Visible
-        txtW3_8.Visible = lbldiag8.Visible
-        txtW4_8.Visible = lbldiag8.Visible
-        txtW5_8.Visible = lbldiag8.Visible
-        txtW6_8.Visible = lbldiag8.Visible
-        txtW7_8.Visible = lbldiag8.Visible
-        lblW8_1.Visible = lbldiag8.Visible
-        lblW8_2.Visible = lbldiag8.Visible
-        lblW8_3.Visible = lbldiag8.Visible
-        lblW8_4.Visible = lbldiag8.Visible
-        lblW8_5.Visible = lbldiag8.Visible
-        lblW8_6.Visible = lbldiag8.Visible
-        lblW8_7.Visible = lbldiag8.Visible
+        txtW1_8.Visible = (strF(8) <> "")
+        txtW2_8.Visible = (strF(8) <> "")
+        txtW3_8.Visible = (strF(8) <> "")
+        txtW4_8.Visible = (strF(8) <> "")
+        txtW5_8.Visible = (strF(8) <> "")
+        txtW6_8.Visible = (strF(8) <> "")
+        txtW7_8.Visible = (strF(8) <> "")
+        lblW8_1.Visible = (strF(8) <> "")
+        lblW8_2.Visible = (strF(8) <> "")
+        lblW8_3.Visible = (strF(8) <> "")
+        lblW8_4.Visible = (strF(8) <> "")
+        lblW8_5.Visible = (strF(8) <> "")
+        lblW8_6.Visible = (strF(8) <> "")
+        lblW8_7.Visible = (strF(8) <> "")
     End Sub
 
     Public Sub VisibleLabelBoxesFeature9()
         'Shows the column head, the diagonal, the weight boxes and the reciprocal labels of Feature 9
         lblFeat9.Text = strF(9)
         lbldiag9.Visible = (strF(9) <> "")
-        txtW1_9.Visible = lbldiag9.Visible
-        txtW2_9.Visible = lbldiag9.Visible
-        txtW3_9.Visible = lbldiag9.Visible
-        txtW4_9.Visible = lbldiag9.Visible
-        txtW5_9.Visible = lbldiag9.Visible
-        txtW6_9.Visible = lbldiag9.Visible
-        txtW7_9.Visible = lbldiag9.Visible
-        txtW8_9.Visible = lbldiag9.Visible
-        lblW9_1.Visible = lbldiag9.Visible
-        lblW9_2.Visible = lbldiag9.Visible
-        lblW9_3.Visible = lbldiag9.Visible
-        lblW9_4.Visible = lbldiag9.Visible
-        lblW9_5.Visible = lbldiag9.Visible
-        lblW9_6.Visible = lbldiag9.Visible
-        lblW9_7.Visible = lbldiag9.Visible
-        lblW9_8.Visible = lbldiag9.Visible
+        txtW1_9.Visible = (strF(9) <> "")
+        txtW2_9.Visible = (strF(9) <> "")
+        txtW3_9.Visible = (strF(9) <> "")
+        txtW4_9.Visible = (strF(9) <> "")
+        txtW5_9.Visible = (strF(9) <> "")
+        txtW6_9.Visible = (strF(9) <> "")
+        txtW7_9.Visible = (strF(9) <> "")
+        txtW8_9.Visible = (strF(9) <> "")
+        lblW9_1.Visible = (strF(9) <> "")
+        lblW9_2.Visible = (strF(9) <> "")
+        lblW9_3.Visible = (strF(9) <> "")
+        lblW9_4.Visible = (strF(9) <> "")
+        lblW9_5.Visible = (strF(9) <> "")
+        lblW9_6.Visible = (strF(9) <> "")
+        lblW9_7.Visible = (strF(9) <> "")
+        lblW9_8.Visible = (strF(9) <> "")
     End Sub
 
     Public Sub VisibleLabelBoxesFeature10()
         'Shows the column head, the diagonal, the weight boxes and the reciprocal labels of Feature 10
         lblFeat10.Text = strF(10)
         lbldiag10.Visible = (strF(10) <> "")
-        txtW1_10.Visible = lbldiag10.Visible
-        txtW2_10.Visible = lbldiag10.Visible
-        txtW3_10.Visible = lbldiag10.Visible
-        txtW4_10.Visible = lbldiag10.Visible
-        txtW5_10.Visible = lbldiag10.Visible
-        txtW6_10.Visible = lbldiag10.Visible
-        txtW7_10.Visible = lbldiag10.Visible
-        txtW8_10.Visible = lbldiag10.Visible
-        txtW9_10.Visible = lbldiag10.Visible
-        lblW10_1.Visible = lbldiag10.Visible
-        lblW10_2.Visible = lbldiag10.Visible
-        lblW10_3.Visible = lbldiag10.Visible
-        lblW10_4.Visible = lbldiag10.Visible
-        lblW10_5.Visible = lbldiag10.Visible
-        lblW10_6.Visible = lbldiag10.Visible
-        lblW10_7.Visible = lbldiag10.Visible
-        lblW10_8.Visible = lbldiag10.Visible
-        lblW10_9.Visible = lbldiag10.Visible
+        txtW1_10.Visible = (strF(10) <> "")
+        txtW2_10.Visible = (strF(10) <> "")
+        txtW3_10.Visible = (strF(10) <> "")
+        txtW4_10.Visible = (strF(10) <> "")
+        txtW5_10.Visible = (strF(10) <> "")
+        txtW6_10.Visible = (strF(10) <> "")
+        txtW7_10.Visible = (strF(10) <> "")
+        txtW8_10.Visible = (strF(10) <> "")
+        txtW9_10.Visible = (strF(10) <> "")
+        lblW10_1.Visible = (strF(10) <> "")
+        lblW10_2.Visible = (strF(10) <> "")
+        lblW10_3.Visible = (strF(10) <> "")
+        lblW10_4.Visible = (strF(10) <> "")
+        lblW10_5.Visible = (strF(10) <> "")
+        lblW10_6.Visible = (strF(10) <> "")
+        lblW10_7.Visible = (strF(10) <> "")
+        lblW10_8.Visible = (strF(10) <> "")
+        lblW10_9.Visible = (strF(10) <> "")
     End Sub
 
     Private Sub txtW1_2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW1_2.LostFocus
