@@ -98,10 +98,10 @@ Partial Public Class Form_AHP
         'Print the bitmap found on the clipboard; 
         'if there is none, the page is cancelled. 
 
-        Dim bMap As System.Drawing.Bitmap
-        Dim aBrush As SolidBrush
-        Dim aFont As Font
-        Dim aStringFormat As StringFormat
+        Dim bMap As System.Drawing.Bitmap = Nothing
+        Dim aBrush As SolidBrush = Nothing
+        Dim aFont As Font = Nothing
+        Dim aStringFormat As StringFormat = Nothing
         Dim devInfo As String
         Dim MapHeight, MapWidth As Integer
         Dim aGraphics As Graphics
@@ -136,13 +136,17 @@ Partial Public Class Form_AHP
                 MapHeight = CInt(IIf(bMap.Height > e.PageBounds.Height - 25, e.PageBounds.Height - 25, bMap.Height))
                 'draw the image from clipboard 
                 aGraphics.DrawImage(bMap, curX, curY, MapWidth, MapHeight)
-                'release the bitmap object 
-                bMap.Dispose()
             Else
                 e.Cancel = True 'nothing in the clipboard to print 
             End If
         Catch ex As Exception
             e.Cancel = True 'some kind of error
+        Finally
+            'release the bitmap and the drawing objects, also when drawing fails
+            If bMap IsNot Nothing Then bMap.Dispose()
+            If aFont IsNot Nothing Then aFont.Dispose()
+            If aBrush IsNot Nothing Then aBrush.Dispose()
+            If aStringFormat IsNot Nothing Then aStringFormat.Dispose()
         End Try
     End Sub
  
