@@ -871,36 +871,44 @@ Partial Public Class Form_AHP
             strFileName = OpenFileDialog1.FileName
             'Open the file selected by the common dialog control
             objStreamReader = New System.IO.StreamReader(strFileName)
+            Try
 
-            ' Read Files data.
+                ' Read Files data.
 
-            'Read number of features
-            txtFileIn = objStreamReader.ReadLine
-
-            ' The first line must convert to a whole number of features. Non-numeric text makes
-            ' this implicit conversion throw InvalidCastException. The layout expected is the one
-            ' Save As writes: the count, then intF names, then the upper-triangle values.
-            intF = txtFileIn
-            For i = 1 To intF
-                'Read each feature name
+                'Read number of features
                 txtFileIn = objStreamReader.ReadLine
-                strF(i) = txtFileIn
-            Next i
 
-            'Store the values above the principal diagonal into the 2d array
-            For i = 1 To intF - 1
-                ' The file holds only the cells above the diagonal, row by row: sngW(1, 2) to
-                ' sngW(1, n), then sngW(2, 3) onward. That is n(n-1)/2 values, six for four
-                ' features. Cells below the diagonal keep the zero set by the reset loop.
-                For j = i + 1 To intF
+                ' The first line must convert to a whole number of features. Non-numeric text makes
+                ' this implicit conversion throw InvalidCastException. The layout expected is the one
+                ' Save As writes: the count, then intF names, then the upper-triangle values.
+                intF = txtFileIn
+                For i = 1 To intF
+                    'Read each feature name
                     txtFileIn = objStreamReader.ReadLine
-                    sngW(i, j) = txtFileIn
-                Next j
-            Next i
+                    strF(i) = txtFileIn
+                Next i
 
-            'Close the file
-            objStreamReader.Close()
-            objStreamReader = Nothing
+                'Store the values above the principal diagonal into the 2d array
+                For i = 1 To intF - 1
+                    ' The file holds only the cells above the diagonal, row by row: sngW(1, 2) to
+                    ' sngW(1, n), then sngW(2, 3) onward. That is n(n-1)/2 values, six for four
+                    ' features. Cells below the diagonal keep the zero set by the reset loop.
+                    For j = i + 1 To intF
+                        txtFileIn = objStreamReader.ReadLine
+                        sngW(i, j) = txtFileIn
+                    Next j
+                Next i
+
+            Catch ex As Exception
+                ' A count or value that is not a number ends the opening here, with the form left
+                ' cleared, instead of ending the program.
+                MsgBox(ex.Message)
+                Exit Sub
+            Finally
+                'Close the file
+                objStreamReader.Close()
+                objStreamReader = Nothing
+            End Try
 
 
             'Initialize text boxes
