@@ -229,7 +229,7 @@ Partial Public Class Form_AHP
     Private Sub txtW1_2_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW1_2.LostFocus
         'Called when the comparison value of Feature 1 against Feature 2 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW1_2.Text)) Then txtW1_2.Text = ""
+        If Not (IsNumeric(txtW1_2.Text)) OrElse CSng(txtW1_2.Text) = 0 Then txtW1_2.Text = ""
         If Not (txtW1_2.Text = "") Then
             sngW(1, 2) = txtW1_2.Text
             sngW(2, 1) = 1 / sngW(1, 2)
@@ -242,7 +242,7 @@ Partial Public Class Form_AHP
     Private Sub txtW1_3_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW1_3.LostFocus
         'Called when the comparison value of Feature 1 against Feature 3 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW1_3.Text)) Then txtW1_3.Text = ""
+        If Not (IsNumeric(txtW1_3.Text)) OrElse CSng(txtW1_3.Text) = 0 Then txtW1_3.Text = ""
         If Not (txtW1_3.Text = "") Then
             sngW(1, 3) = txtW1_3.Text
             sngW(3, 1) = 1 / sngW(1, 3)
@@ -255,7 +255,7 @@ Partial Public Class Form_AHP
     Private Sub txtW1_4_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW1_4.LostFocus
         'Called when the comparison value of Feature 1 against Feature 4 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW1_4.Text)) Then txtW1_4.Text = ""
+        If Not (IsNumeric(txtW1_4.Text)) OrElse CSng(txtW1_4.Text) = 0 Then txtW1_4.Text = ""
         If Not (txtW1_4.Text = "") Then
             sngW(1, 4) = txtW1_4.Text
             sngW(4, 1) = 1 / sngW(1, 4)
@@ -268,7 +268,7 @@ Partial Public Class Form_AHP
     Private Sub txtW1_5_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW1_5.LostFocus
         'Called when the comparison value of Feature 1 against Feature 5 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW1_5.Text)) Then txtW1_5.Text = ""
+        If Not (IsNumeric(txtW1_5.Text)) OrElse CSng(txtW1_5.Text) = 0 Then txtW1_5.Text = ""
         If Not (txtW1_5.Text = "") Then
             sngW(1, 5) = txtW1_5.Text
             sngW(5, 1) = 1 / sngW(1, 5)
@@ -281,7 +281,7 @@ Partial Public Class Form_AHP
     Private Sub txtW1_6_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW1_6.LostFocus
         'Called when the comparison value of Feature 1 against Feature 6 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW1_6.Text)) Then txtW1_6.Text = ""
+        If Not (IsNumeric(txtW1_6.Text)) OrElse CSng(txtW1_6.Text) = 0 Then txtW1_6.Text = ""
         If Not (txtW1_6.Text = "") Then
             sngW(1, 6) = txtW1_6.Text
             sngW(6, 1) = 1 / sngW(1, 6)
@@ -294,7 +294,7 @@ Partial Public Class Form_AHP
     Private Sub txtW1_7_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW1_7.LostFocus
         'Called when the comparison value of Feature 1 against Feature 7 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW1_7.Text)) Then txtW1_7.Text = ""
+        If Not (IsNumeric(txtW1_7.Text)) OrElse CSng(txtW1_7.Text) = 0 Then txtW1_7.Text = ""
         If Not (txtW1_7.Text = "") Then
             sngW(1, 7) = txtW1_7.Text
             sngW(7, 1) = 1 / sngW(1, 7)
@@ -307,7 +307,7 @@ Partial Public Class Form_AHP
     Private Sub txtW1_8_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW1_8.LostFocus
         'Called when the comparison value of Feature 1 against Feature 8 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW1_8.Text)) Then txtW1_8.Text = ""
+        If Not (IsNumeric(txtW1_8.Text)) OrElse CSng(txtW1_8.Text) = 0 Then txtW1_8.Text = ""
         If Not (txtW1_8.Text = "") Then
             sngW(1, 8) = txtW1_8.Text
             sngW(8, 1) = 1 / sngW(1, 8)
@@ -320,7 +320,7 @@ Partial Public Class Form_AHP
     Private Sub txtW1_9_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW1_9.LostFocus
         'Called when the comparison value of Feature 1 against Feature 9 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW1_9.Text)) Then txtW1_9.Text = ""
+        If Not (IsNumeric(txtW1_9.Text)) OrElse CSng(txtW1_9.Text) = 0 Then txtW1_9.Text = ""
         If Not (txtW1_9.Text = "") Then
             sngW(1, 9) = txtW1_9.Text
             sngW(9, 1) = 1 / sngW(1, 9)
@@ -333,7 +333,7 @@ Partial Public Class Form_AHP
     Private Sub txtW1_10_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW1_10.LostFocus
         'Called when the comparison value of Feature 1 against Feature 10 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW1_10.Text)) Then txtW1_10.Text = ""
+        If Not (IsNumeric(txtW1_10.Text)) OrElse CSng(txtW1_10.Text) = 0 Then txtW1_10.Text = ""
         If Not (txtW1_10.Text = "") Then
             sngW(1, 10) = txtW1_10.Text
             sngW(10, 1) = 1 / sngW(1, 10)
@@ -346,7 +346,7 @@ Partial Public Class Form_AHP
     Private Sub txtW2_3_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW2_3.LostFocus
         'Called when the comparison value of Feature 2 against Feature 3 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW2_3.Text)) Then txtW2_3.Text = ""
+        If Not (IsNumeric(txtW2_3.Text)) OrElse CSng(txtW2_3.Text) = 0 Then txtW2_3.Text = ""
         If Not (txtW2_3.Text = "") Then
             sngW(2, 3) = txtW2_3.Text
             sngW(3, 2) = 1 / sngW(2, 3)
@@ -359,7 +359,7 @@ Partial Public Class Form_AHP
     Private Sub txtW2_4_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW2_4.LostFocus
         'Called when the comparison value of Feature 2 against Feature 4 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW2_4.Text)) Then txtW2_4.Text = ""
+        If Not (IsNumeric(txtW2_4.Text)) OrElse CSng(txtW2_4.Text) = 0 Then txtW2_4.Text = ""
         If Not (txtW2_4.Text = "") Then
             sngW(2, 4) = txtW2_4.Text
             sngW(4, 2) = 1 / sngW(2, 4)
@@ -372,7 +372,7 @@ Partial Public Class Form_AHP
     Private Sub txtW2_5_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW2_5.LostFocus
         'Called when the comparison value of Feature 2 against Feature 5 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW2_5.Text)) Then txtW2_5.Text = ""
+        If Not (IsNumeric(txtW2_5.Text)) OrElse CSng(txtW2_5.Text) = 0 Then txtW2_5.Text = ""
         If Not (txtW2_5.Text = "") Then
             sngW(2, 5) = txtW2_5.Text
             sngW(5, 2) = 1 / sngW(2, 5)
@@ -385,7 +385,7 @@ Partial Public Class Form_AHP
     Private Sub txtW2_6_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW2_6.LostFocus
         'Called when the comparison value of Feature 2 against Feature 6 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW2_6.Text)) Then txtW2_6.Text = ""
+        If Not (IsNumeric(txtW2_6.Text)) OrElse CSng(txtW2_6.Text) = 0 Then txtW2_6.Text = ""
         If Not (txtW2_6.Text = "") Then
             sngW(2, 6) = txtW2_6.Text
             sngW(6, 2) = 1 / sngW(2, 6)
@@ -398,7 +398,7 @@ Partial Public Class Form_AHP
     Private Sub txtW2_7_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW2_7.LostFocus
         'Called when the comparison value of Feature 2 against Feature 7 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW2_7.Text)) Then txtW2_7.Text = ""
+        If Not (IsNumeric(txtW2_7.Text)) OrElse CSng(txtW2_7.Text) = 0 Then txtW2_7.Text = ""
         If Not (txtW2_7.Text = "") Then
             sngW(2, 7) = txtW2_7.Text
             sngW(7, 2) = 1 / sngW(2, 7)
@@ -416,16 +416,15 @@ Partial Public Class Form_AHP
     Private Sub txtW2_8_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW2_8.LostFocus
         'Called when the comparison value of Feature 2 against Feature 8 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW2_8.Text)) Then txtW2_8.Text = ""
+        If Not (IsNumeric(txtW2_8.Text)) OrElse CSng(txtW2_8.Text) = 0 Then txtW2_8.Text = ""
         ' An emptied box only blanks the reciprocal label. sngW(2, 8) and sngW(8, 2) keep whatever
         ' they held before, and the same holds in every handler below.
         If Not (txtW2_8.Text = "") Then
             ' This implicit String-to-Single conversion uses the current culture's number format
             ' and keeps about seven significant digits.
             sngW(2, 8) = txtW2_8.Text
-            ' A value of 0 passes IsNumeric, and the Single division then gives positive infinity
-            ' instead of raising an error. Negative values also pass and get a negative
-            ' reciprocal.
+            ' 0 has no reciprocal, so the check above empties its box as it does text. Negative
+            ' values pass and get a negative reciprocal.
             sngW(8, 2) = 1 / sngW(2, 8)
             ' Shows two to four decimals. For example, 1/4 shows as 0.25, 1/8 as 0.125 and 1/3 as
             ' 0.3333.
@@ -438,7 +437,7 @@ Partial Public Class Form_AHP
     Private Sub txtW2_9_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW2_9.LostFocus
         'Called when the comparison value of Feature 2 against Feature 9 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW2_9.Text)) Then txtW2_9.Text = ""
+        If Not (IsNumeric(txtW2_9.Text)) OrElse CSng(txtW2_9.Text) = 0 Then txtW2_9.Text = ""
         If Not (txtW2_9.Text = "") Then
             sngW(2, 9) = txtW2_9.Text
             sngW(9, 2) = 1 / sngW(2, 9)
@@ -451,7 +450,7 @@ Partial Public Class Form_AHP
     Private Sub txtW2_10_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW2_10.LostFocus
         'Called when the comparison value of Feature 2 against Feature 10 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW2_10.Text)) Then txtW2_10.Text = ""
+        If Not (IsNumeric(txtW2_10.Text)) OrElse CSng(txtW2_10.Text) = 0 Then txtW2_10.Text = ""
         If Not (txtW2_10.Text = "") Then
             sngW(2, 10) = txtW2_10.Text
             sngW(10, 2) = 1 / sngW(2, 10)
@@ -464,7 +463,7 @@ Partial Public Class Form_AHP
     Private Sub txtW3_4_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW3_4.LostFocus
         'Called when the comparison value of Feature 3 against Feature 4 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW3_4.Text)) Then txtW3_4.Text = ""
+        If Not (IsNumeric(txtW3_4.Text)) OrElse CSng(txtW3_4.Text) = 0 Then txtW3_4.Text = ""
         If Not (txtW3_4.Text = "") Then
             sngW(3, 4) = txtW3_4.Text
             sngW(4, 3) = 1 / sngW(3, 4)
@@ -477,7 +476,7 @@ Partial Public Class Form_AHP
     Private Sub txtW3_5_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW3_5.LostFocus
         'Called when the comparison value of Feature 3 against Feature 5 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW3_5.Text)) Then txtW3_5.Text = ""
+        If Not (IsNumeric(txtW3_5.Text)) OrElse CSng(txtW3_5.Text) = 0 Then txtW3_5.Text = ""
         If Not (txtW3_5.Text = "") Then
             sngW(3, 5) = txtW3_5.Text
             sngW(5, 3) = 1 / sngW(3, 5)
@@ -490,7 +489,7 @@ Partial Public Class Form_AHP
     Private Sub txtW3_6_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW3_6.LostFocus
         'Called when the comparison value of Feature 3 against Feature 6 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW3_6.Text)) Then txtW3_6.Text = ""
+        If Not (IsNumeric(txtW3_6.Text)) OrElse CSng(txtW3_6.Text) = 0 Then txtW3_6.Text = ""
         If Not (txtW3_6.Text = "") Then
             sngW(3, 6) = txtW3_6.Text
             sngW(6, 3) = 1 / sngW(3, 6)
@@ -503,7 +502,7 @@ Partial Public Class Form_AHP
     Private Sub txtW3_7_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW3_7.LostFocus
         'Called when the comparison value of Feature 3 against Feature 7 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW3_7.Text)) Then txtW3_7.Text = ""
+        If Not (IsNumeric(txtW3_7.Text)) OrElse CSng(txtW3_7.Text) = 0 Then txtW3_7.Text = ""
         If Not (txtW3_7.Text = "") Then
             sngW(3, 7) = txtW3_7.Text
             sngW(7, 3) = 1 / sngW(3, 7)
@@ -516,7 +515,7 @@ Partial Public Class Form_AHP
     Private Sub txtW3_8_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW3_8.LostFocus
         'Called when the comparison value of Feature 3 against Feature 8 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW3_8.Text)) Then txtW3_8.Text = ""
+        If Not (IsNumeric(txtW3_8.Text)) OrElse CSng(txtW3_8.Text) = 0 Then txtW3_8.Text = ""
         If Not (txtW3_8.Text = "") Then
             sngW(3, 8) = txtW3_8.Text
             sngW(8, 3) = 1 / sngW(3, 8)
@@ -529,7 +528,7 @@ Partial Public Class Form_AHP
     Private Sub txtW3_9_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW3_9.LostFocus
         'Called when the comparison value of Feature 3 against Feature 9 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW3_9.Text)) Then txtW3_9.Text = ""
+        If Not (IsNumeric(txtW3_9.Text)) OrElse CSng(txtW3_9.Text) = 0 Then txtW3_9.Text = ""
         If Not (txtW3_9.Text = "") Then
             sngW(3, 9) = txtW3_9.Text
             sngW(9, 3) = 1 / sngW(3, 9)
@@ -542,7 +541,7 @@ Partial Public Class Form_AHP
     Private Sub txtW3_10_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW3_10.LostFocus
         'Called when the comparison value of Feature 3 against Feature 10 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW3_10.Text)) Then txtW3_10.Text = ""
+        If Not (IsNumeric(txtW3_10.Text)) OrElse CSng(txtW3_10.Text) = 0 Then txtW3_10.Text = ""
         If Not (txtW3_10.Text = "") Then
             sngW(3, 10) = txtW3_10.Text
             sngW(10, 3) = 1 / sngW(3, 10)
@@ -555,7 +554,7 @@ Partial Public Class Form_AHP
     Private Sub txtW4_5_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW4_5.LostFocus
         'Called when the comparison value of Feature 4 against Feature 5 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW4_5.Text)) Then txtW4_5.Text = ""
+        If Not (IsNumeric(txtW4_5.Text)) OrElse CSng(txtW4_5.Text) = 0 Then txtW4_5.Text = ""
         If Not (txtW4_5.Text = "") Then
             sngW(4, 5) = txtW4_5.Text
             sngW(5, 4) = 1 / sngW(4, 5)
@@ -568,7 +567,7 @@ Partial Public Class Form_AHP
     Private Sub txtW4_6_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW4_6.LostFocus
         'Called when the comparison value of Feature 4 against Feature 6 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW4_6.Text)) Then txtW4_6.Text = ""
+        If Not (IsNumeric(txtW4_6.Text)) OrElse CSng(txtW4_6.Text) = 0 Then txtW4_6.Text = ""
         If Not (txtW4_6.Text = "") Then
             sngW(4, 6) = txtW4_6.Text
             sngW(6, 4) = 1 / sngW(4, 6)
@@ -581,7 +580,7 @@ Partial Public Class Form_AHP
     Private Sub txtW4_7_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW4_7.LostFocus
         'Called when the comparison value of Feature 4 against Feature 7 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW4_7.Text)) Then txtW4_7.Text = ""
+        If Not (IsNumeric(txtW4_7.Text)) OrElse CSng(txtW4_7.Text) = 0 Then txtW4_7.Text = ""
         If Not (txtW4_7.Text = "") Then
             sngW(4, 7) = txtW4_7.Text
             sngW(7, 4) = 1 / sngW(4, 7)
@@ -594,7 +593,7 @@ Partial Public Class Form_AHP
     Private Sub txtW4_8_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW4_8.LostFocus
         'Called when the comparison value of Feature 4 against Feature 8 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW4_8.Text)) Then txtW4_8.Text = ""
+        If Not (IsNumeric(txtW4_8.Text)) OrElse CSng(txtW4_8.Text) = 0 Then txtW4_8.Text = ""
         If Not (txtW4_8.Text = "") Then
             sngW(4, 8) = txtW4_8.Text
             sngW(8, 4) = 1 / sngW(4, 8)
@@ -607,7 +606,7 @@ Partial Public Class Form_AHP
     Private Sub txtW4_9_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW4_9.LostFocus
         'Called when the comparison value of Feature 4 against Feature 9 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW4_9.Text)) Then txtW4_9.Text = ""
+        If Not (IsNumeric(txtW4_9.Text)) OrElse CSng(txtW4_9.Text) = 0 Then txtW4_9.Text = ""
         If Not (txtW4_9.Text = "") Then
             sngW(4, 9) = txtW4_9.Text
             sngW(9, 4) = 1 / sngW(4, 9)
@@ -620,7 +619,7 @@ Partial Public Class Form_AHP
     Private Sub txtW4_10_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW4_10.LostFocus
         'Called when the comparison value of Feature 4 against Feature 10 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW4_10.Text)) Then txtW4_10.Text = ""
+        If Not (IsNumeric(txtW4_10.Text)) OrElse CSng(txtW4_10.Text) = 0 Then txtW4_10.Text = ""
         If Not (txtW4_10.Text = "") Then
             sngW(4, 10) = txtW4_10.Text
             sngW(10, 4) = 1 / sngW(4, 10)
@@ -633,7 +632,7 @@ Partial Public Class Form_AHP
     Private Sub txtW5_6_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW5_6.LostFocus
         'Called when the comparison value of Feature 5 against Feature 6 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW5_6.Text)) Then txtW5_6.Text = ""
+        If Not (IsNumeric(txtW5_6.Text)) OrElse CSng(txtW5_6.Text) = 0 Then txtW5_6.Text = ""
         If Not (txtW5_6.Text = "") Then
             sngW(5, 6) = txtW5_6.Text
             sngW(6, 5) = 1 / sngW(5, 6)
@@ -646,7 +645,7 @@ Partial Public Class Form_AHP
     Private Sub txtW5_7_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW5_7.LostFocus
         'Called when the comparison value of Feature 5 against Feature 7 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW5_7.Text)) Then txtW5_7.Text = ""
+        If Not (IsNumeric(txtW5_7.Text)) OrElse CSng(txtW5_7.Text) = 0 Then txtW5_7.Text = ""
         If Not (txtW5_7.Text = "") Then
             sngW(5, 7) = txtW5_7.Text
             sngW(7, 5) = 1 / sngW(5, 7)
@@ -659,7 +658,7 @@ Partial Public Class Form_AHP
     Private Sub txtW5_8_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW5_8.LostFocus
         'Called when the comparison value of Feature 5 against Feature 8 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW5_8.Text)) Then txtW5_8.Text = ""
+        If Not (IsNumeric(txtW5_8.Text)) OrElse CSng(txtW5_8.Text) = 0 Then txtW5_8.Text = ""
         If Not (txtW5_8.Text = "") Then
             sngW(5, 8) = txtW5_8.Text
             sngW(8, 5) = 1 / sngW(5, 8)
@@ -672,7 +671,7 @@ Partial Public Class Form_AHP
     Private Sub txtW5_9_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW5_9.LostFocus
         'Called when the comparison value of Feature 5 against Feature 9 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW5_9.Text)) Then txtW5_9.Text = ""
+        If Not (IsNumeric(txtW5_9.Text)) OrElse CSng(txtW5_9.Text) = 0 Then txtW5_9.Text = ""
         If Not (txtW5_9.Text = "") Then
             sngW(5, 9) = txtW5_9.Text
             sngW(9, 5) = 1 / sngW(5, 9)
@@ -685,7 +684,7 @@ Partial Public Class Form_AHP
     Private Sub txtW5_10_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW5_10.LostFocus
         'Called when the comparison value of Feature 5 against Feature 10 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW5_10.Text)) Then txtW5_10.Text = ""
+        If Not (IsNumeric(txtW5_10.Text)) OrElse CSng(txtW5_10.Text) = 0 Then txtW5_10.Text = ""
         If Not (txtW5_10.Text = "") Then
             sngW(5, 10) = txtW5_10.Text
             sngW(10, 5) = 1 / sngW(5, 10)
@@ -698,7 +697,7 @@ Partial Public Class Form_AHP
     Private Sub txtW6_7_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW6_7.LostFocus
         'Called when the comparison value of Feature 6 against Feature 7 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW6_7.Text)) Then txtW6_7.Text = ""
+        If Not (IsNumeric(txtW6_7.Text)) OrElse CSng(txtW6_7.Text) = 0 Then txtW6_7.Text = ""
         If Not (txtW6_7.Text = "") Then
             sngW(6, 7) = txtW6_7.Text
             sngW(7, 6) = 1 / sngW(6, 7)
@@ -711,7 +710,7 @@ Partial Public Class Form_AHP
     Private Sub txtW6_8_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW6_8.LostFocus
         'Called when the comparison value of Feature 6 against Feature 8 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW6_8.Text)) Then txtW6_8.Text = ""
+        If Not (IsNumeric(txtW6_8.Text)) OrElse CSng(txtW6_8.Text) = 0 Then txtW6_8.Text = ""
         If Not (txtW6_8.Text = "") Then
             sngW(6, 8) = txtW6_8.Text
             sngW(8, 6) = 1 / sngW(6, 8)
@@ -724,7 +723,7 @@ Partial Public Class Form_AHP
     Private Sub txtW6_9_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW6_9.LostFocus
         'Called when the comparison value of Feature 6 against Feature 9 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW6_9.Text)) Then txtW6_9.Text = ""
+        If Not (IsNumeric(txtW6_9.Text)) OrElse CSng(txtW6_9.Text) = 0 Then txtW6_9.Text = ""
         If Not (txtW6_9.Text = "") Then
             sngW(6, 9) = txtW6_9.Text
             sngW(9, 6) = 1 / sngW(6, 9)
@@ -737,7 +736,7 @@ Partial Public Class Form_AHP
     Private Sub txtW6_10_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW6_10.LostFocus
         'Called when the comparison value of Feature 6 against Feature 10 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW6_10.Text)) Then txtW6_10.Text = ""
+        If Not (IsNumeric(txtW6_10.Text)) OrElse CSng(txtW6_10.Text) = 0 Then txtW6_10.Text = ""
         If Not (txtW6_10.Text = "") Then
             sngW(6, 10) = txtW6_10.Text
             sngW(10, 6) = 1 / sngW(6, 10)
@@ -750,7 +749,7 @@ Partial Public Class Form_AHP
     Private Sub txtW7_8_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW7_8.LostFocus
         'Called when the comparison value of Feature 7 against Feature 8 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW7_8.Text)) Then txtW7_8.Text = ""
+        If Not (IsNumeric(txtW7_8.Text)) OrElse CSng(txtW7_8.Text) = 0 Then txtW7_8.Text = ""
         If Not (txtW7_8.Text = "") Then
             sngW(7, 8) = txtW7_8.Text
             sngW(8, 7) = 1 / sngW(7, 8)
@@ -763,7 +762,7 @@ Partial Public Class Form_AHP
     Private Sub txtW7_9_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW7_9.LostFocus
         'Called when the comparison value of Feature 7 against Feature 9 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW7_9.Text)) Then txtW7_9.Text = ""
+        If Not (IsNumeric(txtW7_9.Text)) OrElse CSng(txtW7_9.Text) = 0 Then txtW7_9.Text = ""
         If Not (txtW7_9.Text = "") Then
             sngW(7, 9) = txtW7_9.Text
             sngW(9, 7) = 1 / sngW(7, 9)
@@ -776,7 +775,7 @@ Partial Public Class Form_AHP
     Private Sub txtW7_10_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW7_10.LostFocus
         'Called when the comparison value of Feature 7 against Feature 10 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW7_10.Text)) Then txtW7_10.Text = ""
+        If Not (IsNumeric(txtW7_10.Text)) OrElse CSng(txtW7_10.Text) = 0 Then txtW7_10.Text = ""
         If Not (txtW7_10.Text = "") Then
             sngW(7, 10) = txtW7_10.Text
             sngW(10, 7) = 1 / sngW(7, 10)
@@ -789,7 +788,7 @@ Partial Public Class Form_AHP
     Private Sub txtW8_9_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW8_9.LostFocus
         'Called when the comparison value of Feature 8 against Feature 9 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW8_9.Text)) Then txtW8_9.Text = ""
+        If Not (IsNumeric(txtW8_9.Text)) OrElse CSng(txtW8_9.Text) = 0 Then txtW8_9.Text = ""
         If Not (txtW8_9.Text = "") Then
             sngW(8, 9) = txtW8_9.Text
             sngW(9, 8) = 1 / sngW(8, 9)
@@ -802,7 +801,7 @@ Partial Public Class Form_AHP
     Private Sub txtW8_10_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW8_10.LostFocus
         'Called when the comparison value of Feature 8 against Feature 10 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW8_10.Text)) Then txtW8_10.Text = ""
+        If Not (IsNumeric(txtW8_10.Text)) OrElse CSng(txtW8_10.Text) = 0 Then txtW8_10.Text = ""
         If Not (txtW8_10.Text = "") Then
             sngW(8, 10) = txtW8_10.Text
             sngW(10, 8) = 1 / sngW(8, 10)
@@ -815,7 +814,7 @@ Partial Public Class Form_AHP
     Private Sub txtW9_10_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtW9_10.LostFocus
         'Called when the comparison value of Feature 9 against Feature 10 is changed
         'Purpose is to either reject improper input or store the value and its reciprocal
-        If Not (IsNumeric(txtW9_10.Text)) Then txtW9_10.Text = ""
+        If Not (IsNumeric(txtW9_10.Text)) OrElse CSng(txtW9_10.Text) = 0 Then txtW9_10.Text = ""
         If Not (txtW9_10.Text = "") Then
             sngW(9, 10) = txtW9_10.Text
             sngW(10, 9) = 1 / sngW(9, 10)
