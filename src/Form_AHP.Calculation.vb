@@ -2,8 +2,6 @@ Imports System.Drawing.Printing
 
 
 Partial Public Class Form_AHP
-    Inherits System.Windows.Forms.Form
-
     Private WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
 
 #Region "DECLARATIONS AND INJECTIONS"

@@ -1,7 +1,5 @@
 Partial Public Class Form_AHP
 
-    Inherits System.Windows.Forms.Form
-
     Private Sub txtFeature1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtFeature1.LostFocus
         'Called when the name of Feature 1 is changed
         'Purpose is to store the name and show or hide the part of the matrix for Feature 1

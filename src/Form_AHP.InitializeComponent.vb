@@ -1,6 +1,4 @@
 Partial Public Class Form_AHP
-    Inherits System.Windows.Forms.Form
-
 #Region "Windows Form Designer generated code "
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
 

@@ -1,6 +1,4 @@
 Partial Class Form_AHP
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents txtW5_8 As System.Windows.Forms.TextBox
     Friend WithEvents txtW6_8 As System.Windows.Forms.TextBox
     Friend WithEvents txtW7_8 As System.Windows.Forms.TextBox

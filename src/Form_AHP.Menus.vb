@@ -3,8 +3,6 @@ Option Explicit On
 Imports System.Drawing.Printing
 
 Partial Public Class Form_AHP
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' Writes the entries as LF-separated lines: the feature count, then intF names, then the
     ''' upper-triangle weights. For intF = 3 that is 1 + 3 + 3 = 7 lines.

@@ -1,6 +1,4 @@
 Partial Class Form_AHP
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents lblW7_6 As System.Windows.Forms.Label
     Friend WithEvents lblW8_1 As System.Windows.Forms.Label
     Friend WithEvents lblW8_2 As System.Windows.Forms.Label

@@ -1,6 +1,4 @@
 Partial Class Form_AHP
-    Inherits System.Windows.Forms.Form
-
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents txtFeature1 As System.Windows.Forms.TextBox
     Friend WithEvents txtFeature2 As System.Windows.Forms.TextBox
