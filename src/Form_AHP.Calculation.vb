@@ -1,6 +1,3 @@
-Imports System.Drawing.Printing
-
-
 Partial Public Class Form_AHP
     Private WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
 

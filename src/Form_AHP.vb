@@ -55,12 +55,6 @@ Partial Class Form_AHP
     ''' </summary>
     Dim i As Integer 'global counter
     Dim j As Integer 'global counter
-    ''' <summary>
-    ''' Shared scratch values; their contents are not valid across a call to another method that
-    ''' also writes them.
-    ''' </summary>
-    Dim temp As Double 'temporary variable
-    Dim temp2 As String 'temporary string variable
     Dim flagga1 As Boolean
     Dim flagga2 As Boolean
 
