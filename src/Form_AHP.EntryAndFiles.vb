@@ -872,17 +872,14 @@ Partial Public Class Form_AHP
 
                 ' Read Files data.
 
-                'Read number of features
-                txtFileIn = objStreamReader.ReadLine
-
                 ' The first line must convert to a whole number of features. Non-numeric text makes
                 ' this implicit conversion throw InvalidCastException. The layout expected is the one
                 ' Save As writes: the count, then intF names, then the upper-triangle values.
-                intF = txtFileIn
+                'Read number of features
+                intF = objStreamReader.ReadLine
                 For i = 1 To intF
                     'Read each feature name
-                    txtFileIn = objStreamReader.ReadLine
-                    strF(i) = txtFileIn
+                    strF(i) = objStreamReader.ReadLine
                 Next i
 
                 'Store the values above the principal diagonal into the 2d array
@@ -891,8 +888,7 @@ Partial Public Class Form_AHP
                     ' sngW(1, n), then sngW(2, 3) onward. That is n(n-1)/2 values, six for four
                     ' features. Cells below the diagonal keep the zero set by the reset loop.
                     For j = i + 1 To intF
-                        txtFileIn = objStreamReader.ReadLine
-                        sngW(i, j) = txtFileIn
+                        sngW(i, j) = objStreamReader.ReadLine
                     Next j
                 Next i
 
@@ -949,17 +945,13 @@ Partial Public Class Form_AHP
 
 
         Dim objStreamWriter As System.IO.StreamWriter
-        Dim strVal As String
-        strVal = ""
         'First part of file to be exported
-        strVal = "Results from AHP v 2.0" & vbCrLf & vbCrLf & "Number of Features: "
         ' txtFileOut is rebuilt from the start here, as in Save As, so neither output carries text
         ' left over by the other.
-        txtFileOut = strVal
-        strVal = intF
+        txtFileOut = "Results from AHP v 2.0" & vbCrLf & vbCrLf & "Number of Features: "
         ' The count follows a tab, so it lands in the second column when the report is opened as
         ' tab-separated data.
-        txtFileOut = txtFileOut & vbTab & strVal & vbCrLf & vbCrLf
+        txtFileOut = txtFileOut & vbTab & intF & vbCrLf & vbCrLf
         txtFileOut = txtFileOut & "Pairwise comparison matrix" & vbTab & "Feature"
         For i = 1 To intF
             txtFileOut = txtFileOut & vbTab & strF(i)
@@ -967,14 +959,12 @@ Partial Public Class Form_AHP
         txtFileOut = txtFileOut & vbCrLf
         'Exports the pair wise comparison matrix
         For j = 1 To intF
-            strVal = j
-            txtFileOut = txtFileOut & strVal & vbTab & strF(j)
+            txtFileOut = txtFileOut & j & vbTab & strF(j)
             For i = 1 To intF
                 ' Values are written unformatted in the current culture's format. For example, 1/3
                 ' held as a Single appears as 0.3333333, not the rounded 0.3333 of the on-screen
                 ' label.
-                strVal = sngW(i, j)
-                txtFileOut = txtFileOut & vbTab & strVal
+                txtFileOut = txtFileOut & vbTab & sngW(i, j)
             Next i
             txtFileOut = txtFileOut & vbCrLf
         Next j
@@ -983,24 +973,19 @@ Partial Public Class Form_AHP
         txtFileOut = txtFileOut & "Results - Relative weights in feature order" & vbTab & "Feature" & vbTab & "Weight" & vbCrLf
         'Exports the relative weights in original feature order
         For i = 1 To intF
-            strVal = i
-            txtFileOut = txtFileOut & strVal & vbTab & strF(i) & vbTab
-            strVal = dblWR(i)
-            txtFileOut = txtFileOut & strVal & vbCrLf
+            txtFileOut = txtFileOut & i & vbTab & strF(i) & vbTab
+            txtFileOut = txtFileOut & dblWR(i) & vbCrLf
         Next i
         txtFileOut = txtFileOut & vbCrLf
         'Prepares text file to be exported
         txtFileOut = txtFileOut & "Results - Relative weights in weight order" & vbTab & "Feature" & vbTab & "Weight" & vbCrLf
         'Exports the relative weights in ranked feature order
         For i = intF To 1 Step -1
-            strVal = i
-            txtFileOut = txtFileOut & strVal & vbTab & strRank(i) & vbTab
-            strVal = dblRankWeight(i)
-            txtFileOut = txtFileOut & strVal & vbCrLf
+            txtFileOut = txtFileOut & i & vbTab & strRank(i) & vbTab
+            txtFileOut = txtFileOut & dblRankWeight(i) & vbCrLf
         Next i
         txtFileOut = txtFileOut & vbCrLf
-        strVal = dblConsistencyRatio
-        txtFileOut = txtFileOut & "Consistency Ratio = " & vbTab & strVal
+        txtFileOut = txtFileOut & "Consistency Ratio = " & vbTab & dblConsistencyRatio
         'Prepares common dialog control to allow the user to pick and existing file to
         'overwrite or else enter a new text file name. The common dialog control will
         'show only txt files with a default of all file types.
@@ -1039,11 +1024,8 @@ Partial Public Class Form_AHP
         'Purpose is to save the pairwise comparison matrix through a common dialog
         'control to allow the user to enter a name of a file or else choose to 
         'overwrite an old file name.
-        Dim strVal As String
-        strVal = ""
         'Prepares the pairwise comparison matrix
-        strVal = intF
-        txtFileOut = strVal
+        txtFileOut = intF
         For i = 1 To intF
             ' Lines are separated by vbLf alone, with none after the last value. ReadLine treats a
             ' bare line feed as a line end, so Open reads the lines back in this order. Four
@@ -1055,8 +1037,7 @@ Partial Public Class Form_AHP
                 ' Only cells above the diagonal are saved. Numbers are written in the current
                 ' culture's format, the same format the implicit conversions in Open use when
                 ' reading them back.
-                strVal = sngW(i, j)
-                txtFileOut = txtFileOut & vbLf & strVal
+                txtFileOut = txtFileOut & vbLf & sngW(i, j)
             Next j
         Next i
         'Calls the subroutine that saves the pairwise comparison matrix to the .ahp file.

@@ -8,13 +8,9 @@ Partial Public Class Form_AHP
     ''' upper-triangle weights. For intF = 3 that is 1 + 3 + 3 = 7 lines.
     ''' </summary>
     Private Sub mnuSave_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuSave.Click
-        Dim strF1 As String
-        strF1 = ""
-
         ' The count comes first so a reader of the file knows how many name lines and weight lines
         ' follow.
-        strF1 = CStr(intF)
-        txtFileOut = strF1
+        txtFileOut = CStr(intF)
 
         ' strF is indexed from 1; index 0 is never written here.
         For i = 1 To intF
@@ -28,8 +24,7 @@ Partial Public Class Form_AHP
             For j = i + 1 To intF
                 ' CStr uses the current culture, so the decimal separator in the file follows the
                 ' machine's regional settings.
-                strF1 = CStr(sngW(i, j))
-                txtFileOut = txtFileOut & vbLf & strF1
+                txtFileOut = txtFileOut & vbLf & CStr(sngW(i, j))
             Next j
         Next i
 

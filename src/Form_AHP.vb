@@ -73,11 +73,6 @@ Partial Class Form_AHP
     Dim dblConsistencyRatio As Double ' Consistency ratio is the consistency index divided by the random index
     ' add variable for the Save option
     Dim strFileName As String
-    ''' <summary>
-    ''' Class-level strings start as Nothing until assigned, so a path must be set before it is
-    ''' used.
-    ''' </summary>
-    Dim txtFileIn As String
     Dim txtFileOut As String
 
 End Class
