@@ -24,28 +24,22 @@ Public Module AHPpriorities
 
         NTR = GetTotalNumberofRowsinMatrix1(DoubleArray)
 
-        ReDim DataMatrix(NTR - 1, NTR - 1)
-        ReDim SQ(NTR - 1, NTR - 1)
-
         DataMatrix = DoubleArray   'DoubleArrayMatrix -sätts tillbaka fr a beräkna rankordning per rad
         SQ = Squareit(NTR, NTR, DataMatrix)
 
-        Prio30 = Sum30(SQ, NTR, sng_RowNumber)
-
-        Return Prio30
+        Return Sum30(SQ, NTR, sng_RowNumber)
 
     End Function
 
     Public Function GetTotalNumberofRowsinMatrix1(ByVal DoubleArray(,) As Double) 'Total antal rader
 
-        Dim I As Integer
-        Dim dblTotalNumberofRows As Integer
+        Dim intTotalNumberofRows As Integer
 
         ' Assumes a square matrix, so rows are the square root of the element count: 16 elements
         ' give 4.
-        dblTotalNumberofRows = Math.Sqrt(DoubleArray.Length) 'DoubleArrayMatrix2 and DoubleArrayMatrix all the same; total matrix
+        intTotalNumberofRows = Math.Sqrt(DoubleArray.Length) 'DoubleArrayMatrix2 and DoubleArrayMatrix all the same; total matrix
 
-        Return dblTotalNumberofRows
+        Return intTotalNumberofRows
 
     End Function
 
@@ -54,20 +48,16 @@ Public Module AHPpriorities
         Dim DataArray() As Double
         Dim dbl As Double
 
-        ReDim DataArray(intNumberofRows)
-
         DataArray = GetRowTotals(SquaredArray)
 
         For I = 0 To intNumberofRows - 1
             ' Rows count from 0; a number outside 0 to n-1 matches nothing and 0 is returned.
-            If I = sng_RowNumber = True Then
+            If I = sng_RowNumber Then
                 dbl = DataArray(I)
             End If
         Next
 
-        Sum30 = dbl
-
-        Return Sum30
+        Return dbl
 
     End Function
 
