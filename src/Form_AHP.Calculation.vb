@@ -1,7 +1,7 @@
 Partial Public Class Form_AHP
     Private WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
 
-#Region "DECLARATIONS AND INJECTIONS"
+#Region "DECLARATIONS"
 
     ''' <summary>
     ''' Arrays declared with (10) have indices 0 to 10; only 1 to 10 are used, so index 0 stays
